@@ -1,0 +1,3 @@
+Public Class FrmRelatorio
+
+End Class
