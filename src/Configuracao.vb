@@ -133,6 +133,7 @@ Public Class Configuracao
         ' is cut at that character.
         fd.Password = cnChat(1).Split("=")(1)
         fd.Database = database
+        fd.DataSource = "localhost"
         cn = New FbConnection(fd.ToString)
     End Sub
 End Class

@@ -270,6 +270,7 @@ Public Class Contribuinte
         fd.UserID = cnChat(0).Split("=")(1)
         fd.Password = cnChat(1).Split("=")(1)
         fd.Database = database
+        fd.DataSource = "localhost"
         cn = New FbConnection(fd.ToString)
     End Sub
 End Class

@@ -1,6 +1,12 @@
 Partial Public Class DataSetRelatorio
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class DT_RelMovNfeOffDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
@@ -196,6 +202,726 @@ Partial Public Class DataSetRelatorio
         Private columnInsMunTmd As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DT_RelMovNfeOff"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodCadBicColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodCadBic
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NumDocTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumDocTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomCidTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomCidTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesEndTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesEndTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomBaiTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomBaiTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodEstTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodEstTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CepTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCepTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TipDocTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipDocTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IncEstCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncEstCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RzaSocialCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRzaSocialCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TipDocCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipDocCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NumDocCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumDocCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomCidCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomCidCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodEstCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodEstCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomEndCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomEndCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomBaiCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomBaiCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CepCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCepCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmlCrbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmlCrb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodAtiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodAti
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesAtiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesAti
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DatEmsRpsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDatEmsRps
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NumNotRpsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumNotRps
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc01Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc01
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc09Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc09
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc08Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc08
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc07Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc07
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc06Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc06
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc05Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc05
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc04Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc04
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc03Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc03
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc02Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc02
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt09Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt09
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt08Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt08
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt07Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt07
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt06Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt06
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt05Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt05
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt04Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt04
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt03Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt03
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt02Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt02
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrUnt01Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrUnt01
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc09Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc09
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc08Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc08
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc07Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc07
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc06Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc06
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc05Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc05
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc04Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc04
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc03Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc03
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc02Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc02
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QdeSvc01Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQdeSvc01
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DesSvc12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesSvc12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrDedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrDed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IssRetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIssRet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ImagemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImagem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VlrDscColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVlrDsc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FormaTributacaoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFormaTributacao
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NumNotColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumNot
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodVerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodVer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PerAlqColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerAlq
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InsEstTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInsEstTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VrsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVrs
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObs
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InsMunTmdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInsMunTmd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DT_RelMovNfeOffRow
+            Get
+                Return CType(Me.Rows(index),DT_RelMovNfeOffRow)
+            End Get
+        End Property
+        
+        Public Event DT_RelMovNfeOffRowChanging As DT_RelMovNfeOffRowChangeEventHandler
+        
+        Public Event DT_RelMovNfeOffRowChanged As DT_RelMovNfeOffRowChangeEventHandler
+        
+        Public Event DT_RelMovNfeOffRowDeleting As DT_RelMovNfeOffRowChangeEventHandler
+        
+        Public Event DT_RelMovNfeOffRowDeleted As DT_RelMovNfeOffRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Sub AddDT_RelMovNfeOffRow(ByVal row As DT_RelMovNfeOffRow)
             Me.Rows.Add(row)
         End Sub
@@ -325,6 +1051,308 @@ Partial Public Class DataSetRelatorio
             Me.columnInsMunTmd = MyBase.Columns("InsMunTmd")
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnCodCadBic = New Global.System.Data.DataColumn("CodCadBic", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodCadBic)
+            Me.columnNumDocTmd = New Global.System.Data.DataColumn("NumDocTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumDocTmd)
+            Me.columnNomTmd = New Global.System.Data.DataColumn("NomTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomTmd)
+            Me.columnNomCidTmd = New Global.System.Data.DataColumn("NomCidTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomCidTmd)
+            Me.columnDesEndTmd = New Global.System.Data.DataColumn("DesEndTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesEndTmd)
+            Me.columnNomBaiTmd = New Global.System.Data.DataColumn("NomBaiTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomBaiTmd)
+            Me.columnCodEstTmd = New Global.System.Data.DataColumn("CodEstTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodEstTmd)
+            Me.columnCepTmd = New Global.System.Data.DataColumn("CepTmd", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCepTmd)
+            Me.columnTipDocTmd = New Global.System.Data.DataColumn("TipDocTmd", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipDocTmd)
+            Me.columnIncEstCrb = New Global.System.Data.DataColumn("IncEstCrb", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIncEstCrb)
+            Me.columnRzaSocialCrb = New Global.System.Data.DataColumn("RzaSocialCrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRzaSocialCrb)
+            Me.columnTipDocCrb = New Global.System.Data.DataColumn("TipDocCrb", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipDocCrb)
+            Me.columnNumDocCrb = New Global.System.Data.DataColumn("NumDocCrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumDocCrb)
+            Me.columnNomCidCrb = New Global.System.Data.DataColumn("NomCidCrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomCidCrb)
+            Me.columnCodEstCrb = New Global.System.Data.DataColumn("CodEstCrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodEstCrb)
+            Me.columnNomEndCrb = New Global.System.Data.DataColumn("NomEndCrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomEndCrb)
+            Me.columnNomBaiCrb = New Global.System.Data.DataColumn("NomBaiCrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomBaiCrb)
+            Me.columnCepCrb = New Global.System.Data.DataColumn("CepCrb", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCepCrb)
+            Me.columnEmlCrb = New Global.System.Data.DataColumn("EmlCrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmlCrb)
+            Me.columnCodAti = New Global.System.Data.DataColumn("CodAti", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodAti)
+            Me.columnDesAti = New Global.System.Data.DataColumn("DesAti", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesAti)
+            Me.columnDatEmsRps = New Global.System.Data.DataColumn("DatEmsRps", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDatEmsRps)
+            Me.columnNumNotRps = New Global.System.Data.DataColumn("NumNotRps", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumNotRps)
+            Me.columnDesSvc01 = New Global.System.Data.DataColumn("DesSvc01", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc01)
+            Me.columnDesSvc09 = New Global.System.Data.DataColumn("DesSvc09", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc09)
+            Me.columnDesSvc08 = New Global.System.Data.DataColumn("DesSvc08", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc08)
+            Me.columnDesSvc07 = New Global.System.Data.DataColumn("DesSvc07", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc07)
+            Me.columnDesSvc06 = New Global.System.Data.DataColumn("DesSvc06", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc06)
+            Me.columnDesSvc05 = New Global.System.Data.DataColumn("DesSvc05", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc05)
+            Me.columnDesSvc04 = New Global.System.Data.DataColumn("DesSvc04", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc04)
+            Me.columnDesSvc03 = New Global.System.Data.DataColumn("DesSvc03", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc03)
+            Me.columnDesSvc02 = New Global.System.Data.DataColumn("DesSvc02", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc02)
+            Me.columnDesSvc10 = New Global.System.Data.DataColumn("DesSvc10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc10)
+            Me.columnDesSvc11 = New Global.System.Data.DataColumn("DesSvc11", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc11)
+            Me.columnVlrUnt20 = New Global.System.Data.DataColumn("VlrUnt20", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt20)
+            Me.columnVlrUnt19 = New Global.System.Data.DataColumn("VlrUnt19", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt19)
+            Me.columnVlrUnt18 = New Global.System.Data.DataColumn("VlrUnt18", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt18)
+            Me.columnVlrUnt17 = New Global.System.Data.DataColumn("VlrUnt17", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt17)
+            Me.columnVlrUnt16 = New Global.System.Data.DataColumn("VlrUnt16", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt16)
+            Me.columnVlrUnt15 = New Global.System.Data.DataColumn("VlrUnt15", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt15)
+            Me.columnVlrUnt14 = New Global.System.Data.DataColumn("VlrUnt14", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt14)
+            Me.columnVlrUnt13 = New Global.System.Data.DataColumn("VlrUnt13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt13)
+            Me.columnVlrUnt12 = New Global.System.Data.DataColumn("VlrUnt12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt12)
+            Me.columnVlrUnt11 = New Global.System.Data.DataColumn("VlrUnt11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt11)
+            Me.columnVlrUnt10 = New Global.System.Data.DataColumn("VlrUnt10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt10)
+            Me.columnVlrUnt09 = New Global.System.Data.DataColumn("VlrUnt09", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt09)
+            Me.columnVlrUnt08 = New Global.System.Data.DataColumn("VlrUnt08", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt08)
+            Me.columnVlrUnt07 = New Global.System.Data.DataColumn("VlrUnt07", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt07)
+            Me.columnVlrUnt06 = New Global.System.Data.DataColumn("VlrUnt06", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt06)
+            Me.columnVlrUnt05 = New Global.System.Data.DataColumn("VlrUnt05", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt05)
+            Me.columnVlrUnt04 = New Global.System.Data.DataColumn("VlrUnt04", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt04)
+            Me.columnVlrUnt03 = New Global.System.Data.DataColumn("VlrUnt03", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt03)
+            Me.columnVlrUnt02 = New Global.System.Data.DataColumn("VlrUnt02", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt02)
+            Me.columnVlrUnt01 = New Global.System.Data.DataColumn("VlrUnt01", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrUnt01)
+            Me.columnQdeSvc20 = New Global.System.Data.DataColumn("QdeSvc20", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc20)
+            Me.columnQdeSvc19 = New Global.System.Data.DataColumn("QdeSvc19", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc19)
+            Me.columnQdeSvc18 = New Global.System.Data.DataColumn("QdeSvc18", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc18)
+            Me.columnQdeSvc17 = New Global.System.Data.DataColumn("QdeSvc17", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc17)
+            Me.columnQdeSvc16 = New Global.System.Data.DataColumn("QdeSvc16", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc16)
+            Me.columnQdeSvc15 = New Global.System.Data.DataColumn("QdeSvc15", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc15)
+            Me.columnQdeSvc14 = New Global.System.Data.DataColumn("QdeSvc14", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc14)
+            Me.columnQdeSvc13 = New Global.System.Data.DataColumn("QdeSvc13", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc13)
+            Me.columnQdeSvc12 = New Global.System.Data.DataColumn("QdeSvc12", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc12)
+            Me.columnQdeSvc11 = New Global.System.Data.DataColumn("QdeSvc11", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc11)
+            Me.columnQdeSvc10 = New Global.System.Data.DataColumn("QdeSvc10", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc10)
+            Me.columnQdeSvc09 = New Global.System.Data.DataColumn("QdeSvc09", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc09)
+            Me.columnQdeSvc08 = New Global.System.Data.DataColumn("QdeSvc08", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc08)
+            Me.columnQdeSvc07 = New Global.System.Data.DataColumn("QdeSvc07", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc07)
+            Me.columnQdeSvc06 = New Global.System.Data.DataColumn("QdeSvc06", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc06)
+            Me.columnQdeSvc05 = New Global.System.Data.DataColumn("QdeSvc05", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc05)
+            Me.columnQdeSvc04 = New Global.System.Data.DataColumn("QdeSvc04", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc04)
+            Me.columnQdeSvc03 = New Global.System.Data.DataColumn("QdeSvc03", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc03)
+            Me.columnQdeSvc02 = New Global.System.Data.DataColumn("QdeSvc02", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc02)
+            Me.columnQdeSvc01 = New Global.System.Data.DataColumn("QdeSvc01", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQdeSvc01)
+            Me.columnDesSvc20 = New Global.System.Data.DataColumn("DesSvc20", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc20)
+            Me.columnDesSvc19 = New Global.System.Data.DataColumn("DesSvc19", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc19)
+            Me.columnDesSvc18 = New Global.System.Data.DataColumn("DesSvc18", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc18)
+            Me.columnDesSvc17 = New Global.System.Data.DataColumn("DesSvc17", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc17)
+            Me.columnDesSvc16 = New Global.System.Data.DataColumn("DesSvc16", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc16)
+            Me.columnDesSvc15 = New Global.System.Data.DataColumn("DesSvc15", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc15)
+            Me.columnDesSvc14 = New Global.System.Data.DataColumn("DesSvc14", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc14)
+            Me.columnDesSvc13 = New Global.System.Data.DataColumn("DesSvc13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc13)
+            Me.columnDesSvc12 = New Global.System.Data.DataColumn("DesSvc12", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesSvc12)
+            Me.columnVlrDed = New Global.System.Data.DataColumn("VlrDed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrDed)
+            Me.columnIssRet = New Global.System.Data.DataColumn("IssRet", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIssRet)
+            Me.columnImagem = New Global.System.Data.DataColumn("Imagem", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImagem)
+            Me.columnVlrDsc = New Global.System.Data.DataColumn("VlrDsc", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVlrDsc)
+            Me.columnFormaTributacao = New Global.System.Data.DataColumn("FormaTributacao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFormaTributacao)
+            Me.columnNumNot = New Global.System.Data.DataColumn("NumNot", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumNot)
+            Me.columnCodVer = New Global.System.Data.DataColumn("CodVer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodVer)
+            Me.columnPerAlq = New Global.System.Data.DataColumn("PerAlq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPerAlq)
+            Me.columnInsEstTmd = New Global.System.Data.DataColumn("InsEstTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInsEstTmd)
+            Me.columnVrs = New Global.System.Data.DataColumn("Vrs", GetType(Char), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVrs)
+            Me.columnObs = New Global.System.Data.DataColumn("Obs", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObs)
+            Me.columnInsMunTmd = New Global.System.Data.DataColumn("InsMunTmd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInsMunTmd)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewDT_RelMovNfeOffRow() As DT_RelMovNfeOffRow
+            Return CType(Me.NewRow,DT_RelMovNfeOffRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DT_RelMovNfeOffRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DT_RelMovNfeOffRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent DT_RelMovNfeOffRowChanged(Me, New DT_RelMovNfeOffRowChangeEvent(CType(e.Row,DT_RelMovNfeOffRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent DT_RelMovNfeOffRowChanging(Me, New DT_RelMovNfeOffRowChangeEvent(CType(e.Row,DT_RelMovNfeOffRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent DT_RelMovNfeOffRowDeleted(Me, New DT_RelMovNfeOffRowChangeEvent(CType(e.Row,DT_RelMovNfeOffRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent DT_RelMovNfeOffRowDeleting(Me, New DT_RelMovNfeOffRowChangeEvent(CType(e.Row,DT_RelMovNfeOffRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveDT_RelMovNfeOffRow(ByVal row As DT_RelMovNfeOffRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSetRelatorio = New DataSetRelatorio()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "DT_RelMovNfeOffDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
     End Class
     
 End Class

@@ -1,10 +1,104 @@
 Partial Public Class DataSetRelatorio
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class DT_RelRelacaolRpsRow
         Inherits Global.System.Data.DataRow
         
         Private tableDT_RelRelacaolRps As DT_RelRelacaolRpsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDT_RelRelacaolRps = CType(Me.Table,DT_RelRelacaolRpsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CodCadBic() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDT_RelRelacaolRps.CodCadBicColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodCadBic' in table 'DT_RelRelacaolRps' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDT_RelRelacaolRps.CodCadBicColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RzaSocialCrb() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDT_RelRelacaolRps.RzaSocialCrbColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RzaSocialCrb' in table 'DT_RelRelacaolRps' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDT_RelRelacaolRps.RzaSocialCrbColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NumDocTmd() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDT_RelRelacaolRps.NumDocTmdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumDocTmd' in table 'DT_RelRelacaolRps' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDT_RelRelacaolRps.NumDocTmdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NomTmd() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDT_RelRelacaolRps.NomTmdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomTmd' in table 'DT_RelRelacaolRps' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDT_RelRelacaolRps.NomTmdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NumNotRps() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDT_RelRelacaolRps.NumNotRpsColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumNotRps' in table 'DT_RelRelacaolRps' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDT_RelRelacaolRps.NumNotRpsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DatEmsRps() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDT_RelRelacaolRps.DatEmsRpsColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DatEmsRps' in table 'DT_RelRelacaolRps' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDT_RelRelacaolRps.DatEmsRpsColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property CodAti() As Short

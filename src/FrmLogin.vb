@@ -6,7 +6,7 @@ Partial Public Class FrmLogin
     Dim cn As FbConnection
 
     Dim id As Integer
-    Dim Documento As String
+    Dim Documento As String = ""
     Dim Inscricao As String
     Dim dir As String
     Dim dirBancoDados As String
@@ -186,6 +186,8 @@ Partial Public Class FrmLogin
                     abort = False
                 Else
                     VrsAnterior = VrsBanco
+                    If VrsBanco = 10 Then VrsBanco = AtualizarParaVersao_1_11()
+                    abort = VrsBanco > VrsAnterior
                 End If
 
             End While
@@ -454,6 +456,7 @@ Partial Public Class FrmLogin
         fbb.UserID = strCn(0).Split("=")(1)
         fbb.Password = strCn(1).Split("=")(1)
         fbb.Database = Me.dir
+        fbb.DataSource = "localhost"
         cn = New FbConnection(fbb.ToString)
     End Sub
 

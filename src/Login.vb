@@ -93,6 +93,7 @@ Public Class Login
         cb.UserID = connectionParameters(0).Split(CChar("="))(1)
         cb.Password = connectionParameters(1).Split(CChar("="))(1)
         cb.Database = pDbPath
+        cb.DataSource = "localhost"
 
         Me.cn = New FbConnection(cb.ToString)
     End Sub

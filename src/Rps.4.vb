@@ -22,6 +22,7 @@ Partial Public Class RPS
         connStrBldr.UserID = strCx(0).Split("=")(1)
         connStrBldr.Password = strCx(1).Split("=")(1)
         connStrBldr.Database = localBanco
+        connStrBldr.DataSource = "localhost"
 
         ' All methods share this one connection and open and close it around a single call, so
         ' calls must not overlap.

@@ -232,6 +232,7 @@ Public Class Tomador
         cns.UserID = dadosconn(0).Split("=")(1)
         cns.Password = dadosconn(1).Split("=")(1)
         cns.Database = dbpath
+        cns.DataSource = "localhost"
 
         cn = New FirebirdSql.Data.FirebirdClient.FbConnection(cns.ToString)
 

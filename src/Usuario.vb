@@ -162,6 +162,7 @@ Public Class Usuario
         cns.UserID = dadosconn(0).Split("=")(1)
         cns.Password = dadosconn(1).Split("=")(1)
         cns.Database = dbpath
+        cns.DataSource = "localhost"
 
         cn = New FirebirdSql.Data.FirebirdClient.FbConnection(cns.ToString)
 

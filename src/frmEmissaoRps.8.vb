@@ -451,8 +451,8 @@ Partial Public Class frmEmissaoRPS
     ''' Restores the main menu and turns the toolbar buttons off before closing.
     ''' </summary>
     Private Sub Fechar()
-        MostraMenuPrincipal()
-        HabilitarBotoes(False, False, False, False, False)
+        Menu.MostraMenuPrincipal()
+        Menu.HabilitarBotoes(False, False, False, False, False)
         Close()
     End Sub
 

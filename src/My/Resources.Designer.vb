@@ -1,0 +1,38 @@
+Namespace My.Resources
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "16.0.0.0"), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("Rps_Eletronico.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property Cancelar() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Cancelar"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Confirma() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Confirma"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Imprimir() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Imprimir"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace

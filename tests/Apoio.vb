@@ -1,0 +1,107 @@
+Imports System.Reflection
+Imports FirebirdSql.Data.FirebirdClient
+
+' All tests share one database and the program's default form instances: run them one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>What the tests share: the database the program opens, the program's forms and its message boxes.</summary>
+Friend Module Apoio
+
+    ''' <summary>The database file the program opens (the exe folder's grandparent + "\DBRPS.FDB").</summary>
+    Friend ReadOnly Property ArquivoBanco As String
+        Get
+            Return IO.Path.Combine(IO.Directory.GetParent(IO.Directory.GetParent(My.Application.Info.DirectoryPath).ToString).ToString, "DBRPS.FDB")
+        End Get
+    End Property
+
+    Friend Function Conexao() As FbConnection
+        Dim cb As New FbConnectionStringBuilder With {.DataSource = "localhost", .UserID = "SYSDBA", .Password = "masterkey", .Database = ArquivoBanco, .Pooling = False}
+        Return New FbConnection(cb.ToString)
+    End Function
+
+    ''' <summary>Runs SQL with @p0, @p1, ... as parameters.</summary>
+    Friend Sub Executar(ByVal sql As String, ByVal ParamArray valores() As Object)
+        Using cn = Conexao()
+            cn.Open()
+            Using cmd As New FbCommand(sql, cn)
+                For i = 0 To valores.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, valores(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Friend Function Consultar(ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
+        Using cn = Conexao()
+            cn.Open()
+            Using cmd As New FbCommand(sql, cn)
+                For i = 0 To valores.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, valores(i))
+                Next
+                Dim dt As New DataTable
+                Using da As New FbDataAdapter(cmd)
+                    da.Fill(dt)
+                End Using
+                Return dt
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Empties every table but the version, so that each test starts from its own rows.</summary>
+    Friend Sub LimparBanco()
+        For Each tabela In {"TbRetRps", "TbRpsArz", "TBMOVRPSITE", "TBMOVRPS", "TBTMD", "TbUsr", "TbCfg", "TBATI", "TBCRB"}
+            Executar("DELETE FROM " & tabela)
+        Next
+        Executar("DELETE FROM TBVRS")
+        Executar("INSERT INTO TBVRS (NroVrs) VALUES (11)")
+    End Sub
+
+    ''' <summary>Closes every form the program left open, so that the next test gets new default instances.</summary>
+    Friend Sub FecharFormularios()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>Calls a form's (usually private) handler or method by name.</summary>
+    Friend Function Chamar(ByVal alvo As Object, ByVal metodo As String, ByVal ParamArray argumentos() As Object) As Object
+        Dim m = alvo.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        If argumentos.Length = 0 AndAlso m.GetParameters().Length = 2 Then argumentos = {alvo, EventArgs.Empty}
+        Try
+            Return m.Invoke(alvo, argumentos)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
+    Friend Function Campo(ByVal alvo As Object, ByVal nome As String) As Object
+        Return alvo.GetType().GetField(nome, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(alvo)
+    End Function
+
+    ''' <summary>
+    ''' Runs an action while every message box it opens is answered at once (with the given
+    ''' button, or its default one), and returns the messages shown, in order.
+    ''' </summary>
+    Friend Function ComMensagens(ByVal acao As Action, Optional ByVal resposta As DialogResult = DialogResult.None) As List(Of String)
+        Dim mensagens As New List(Of String)
+        Dim relogio As New Timer With {.Interval = 50}
+        AddHandler relogio.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                                             mensagens.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                             If resposta <> DialogResult.None Then f.DialogResult = resposta
+                                             f.Close()
+                                         End If
+                                     Next
+                                 End Sub
+        relogio.Start()
+        Try
+            acao()
+        Finally
+            relogio.Stop()
+            relogio.Dispose()
+        End Try
+        Return mensagens
+    End Function
+End Module
