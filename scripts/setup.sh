@@ -31,7 +31,7 @@ fi
 
 for exedir in "$@"; do
     mkdir -p "$exedir"
-    parent=$(cd "$exedir/.." && pwd)
+    parent=$(cd "$exedir/../.." && pwd)
     top=$(dirname "$parent")
     db="$parent/DBRPS.FDB"
     if [ ! -f "$db" ]; then
