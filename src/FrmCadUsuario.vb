@@ -12,7 +12,9 @@ Public Class FrmCadUsuario
         'Método criado e disponível no módulo "HabilitaMenu"
         MenuCadUsr.MostraMenuPrincipal()
         MenuCadUsr.HabilitarBotoes(False, False, False, False, False)
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf FrmCadUsuario_Deactivate
+        If Visible Then Me.Close()
     End Sub
 
     Private Sub FrmCadUsuario_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -27,7 +27,9 @@ Public Class FrmCompactaArquivo
     Private Sub Fechar()
         MenuCompactaArquivo.MostraMenuPrincipal()
         MenuCompactaArquivo.HabilitarBotoes(False, False, False, False, False)
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf FrmCompactaArquivo_Deactivate
+        If Visible Then Me.Close()
     End Sub
 #End Region
     Public Sub New()

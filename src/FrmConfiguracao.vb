@@ -15,7 +15,9 @@ Public Class FrmConfiguracao
     Private Sub Fechar()
         MenuConfiguracao.MostraMenuPrincipal()
         MenuConfiguracao.HabilitarBotoes(False, False, False, False, False)
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf FrmConfiguracao_Deactivate
+        If Visible Then Me.Close()
     End Sub
 
     ''' <summary>

@@ -46,7 +46,9 @@ Public Class FrmCopiaSeguranca
         MenuCopiaSeguranca.MostraMenuPrincipal()
         ' All False, undoing the buttons enabled in Load.
         MenuCopiaSeguranca.HabilitarBotoes(False, False, False, False, False)
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf FrmCopiaSeguranca_Deactivate
+        If Visible Then Me.Close()
     End Sub
 
     Public Sub CancelarCampos()

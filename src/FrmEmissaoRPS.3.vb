@@ -201,6 +201,8 @@ Partial Public Class frmEmissaoRPS
         Else
             MskDocumento.Mask = "##,###,###/####-##"
         End If
+        ' Under Mono a new Mask resets TextMaskFormat; Text must stay the bare digits.
+        MskDocumento.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals
 
     End Sub
     Private Sub MskDocumento_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MskDocumento.LostFocus

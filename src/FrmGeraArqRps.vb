@@ -156,7 +156,11 @@ Public Class FrmGeraArqRps
         Call MenuGeraArqRps.MostraMenuPrincipal()
         MenuGeraArqRps.HabilitarBotoes(False, False, False, False, False)
 
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+
+        RemoveHandler Deactivate, AddressOf FrmGeraArqRps_Deactivate
+
+        If Visible Then Me.Close()
     End Sub
 
     Private Sub Cmd_Caminho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Caminho.Click

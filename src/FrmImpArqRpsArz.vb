@@ -63,7 +63,9 @@ Public Class FrmImpArqRpsArz
         '------------------------------------------------------------------------------------
         '   Fecha este Formulário
         '------------------------------------------------------------------------------------
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf FrmImpArqRpsArz_Deactivate
+        If Visible Then Me.Close()
     End Sub
 
 

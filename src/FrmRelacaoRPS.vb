@@ -132,7 +132,9 @@ Public Class FrmRelacaoRPS
 
         MenuRelacRPS.MostraMenuPrincipal()
         MenuRelacRPS.HabilitarBotoes(False, False, False, False, False)
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf FrmRelacaoRPS_Deactivate
+        If Visible Then Me.Close()
     End Sub
 
     Private Sub Msk_PerIni_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Msk_PerIni.GotFocus

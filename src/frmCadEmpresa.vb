@@ -11,7 +11,9 @@ Public Class frmCadEmpresa
         CancelarCampos()
         MenuCadEmpresa.MostraMenuPrincipal()
         MenuCadEmpresa.HabilitarBotoes(False, False, False, False, False)
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf frmCadEmpresa_Deactivate
+        If Visible Then Me.Close()
     End Sub
     ''' <summary>
     ''' Both combos are filled before BuscarContribuinte so the stored state and activity code can

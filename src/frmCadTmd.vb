@@ -16,7 +16,9 @@ Public Class frmCadTmd
     Private Sub Fechar()
         MenuCadTmd.MostraMenuPrincipal()
         MenuCadTmd.HabilitarBotoes(False, False, False, False, False)
-        Me.Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf frmCadTmd_Deactivate
+        If Visible Then Me.Close()
 
     End Sub
 
@@ -55,6 +57,8 @@ Public Class frmCadTmd
         Else
             Me.MskDocumento.Mask = "##,###,###/####-##"
         End If
+        ' Under Mono a new Mask resets TextMaskFormat; Text must stay the bare digits.
+        Me.MskDocumento.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals
 
     End Sub
 

@@ -453,7 +453,9 @@ Partial Public Class frmEmissaoRPS
     Private Sub Fechar()
         Menu.MostraMenuPrincipal()
         Menu.HabilitarBotoes(False, False, False, False, False)
-        Close()
+        ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
+        RemoveHandler Deactivate, AddressOf frmEmissaoRPS_Deactivate
+        If Visible Then Close()
     End Sub
 
     ''' <summary>

@@ -105,3 +105,34 @@ Friend Module Apoio
         Return mensagens
     End Function
 End Module
+
+''' <summary>Rows and forms the tests of several jobs start from.</summary>
+Friend Module Cenario
+    Friend ReadOnly Property Formularios As Global.Rps_Eletronico.My.MyProject.MyForms
+        Get
+            Return Global.Rps_Eletronico.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>A company as the registration screen stores it (TBCRB).</summary>
+    Friend Sub CriarEmpresa(ByVal inscricao As String, ByVal cnpj As String, ByVal razao As String, ByVal senha As String)
+        Executar("INSERT INTO TBCRB (CodCadBic, IncEstCrb, RzaSocialCrb, NumDocCrb, NomCidCrb, CodEstCrb, NomEndCrb, NomBaiCrb, CepCrb, EmlCrb, PswCrb) " &
+                 "VALUES (@p0, 'ISENTO', @p1, @p2, 'CIDADE', 'SP', 'RUA A, 1', 'CENTRO', 12345678, 'a@b.com.br', @p3)", inscricao, razao, cnpj, senha)
+    End Sub
+
+    ''' <summary>Starts the program at its login screen, as My.MyApplication does.</summary>
+    Friend Function AbrirLogin() As FrmLogin
+        Dim login = Formularios.FrmLogin
+        ComMensagens(Sub() login.Show())
+        Return login
+    End Function
+
+    ''' <summary>Logs in to the first company of the list as the given user and returns the main window.</summary>
+    Friend Function Entrar(ByVal usuario As String, ByVal senha As String) As MdiPrincipal
+        Dim login = AbrirLogin()
+        login.cmbCodUsr.SelectedItem = usuario
+        login.TxtSenha.Text = senha
+        ComMensagens(Sub() Chamar(login, "CmdEntrar_Click"))
+        Return Formularios.MdiPrincipal
+    End Function
+End Module
