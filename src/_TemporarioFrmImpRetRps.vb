@@ -1,7 +1,3 @@
-Partial Public Class frmEmissaoRPS
-    Private Sub BuscarRPS()
-    End Sub
-End Class
 Public Class FrmImpRetRps
     Inherits Form
     Friend MenuArquivo As New MenuStrip

@@ -1,0 +1,4 @@
+Partial Public Class frmEmissaoRPS
+    Private Sub BuscarRPS()
+    End Sub
+End Class
