@@ -1,4 +1,0 @@
-Public Class FrmImpRetRps
-    Inherits Form
-    Friend MenuArquivo As New MenuStrip
-End Class
