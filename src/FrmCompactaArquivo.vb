@@ -45,9 +45,8 @@ Public Class FrmCompactaArquivo
     Private Sub Cmd_Caminho_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Cmd_Caminho.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Txt_Caminho.Text = Me.OpenFileDialog1.FileName
-            ' Only the base name is kept, so the package name has no folder: "C:\dados\lote01.txt"
-            ' gives "lote01.RPS".
-            newFileName = System.IO.Path.GetFileNameWithoutExtension(Txt_Caminho.Text) & ".RPS"
+            ' The package goes beside the chosen file: "C:\dados\lote01.txt" gives "C:\dados\lote01.RPS".
+            newFileName = System.IO.Path.ChangeExtension(Txt_Caminho.Text, ".RPS")
             SaveFileDialog1.FileName = newFileName
         End If
     End Sub

@@ -1,0 +1,32 @@
+Imports System.IO
+Imports System.IO.Compression
+
+''' <summary>Utilitários: compressing a chosen file and the database backup.</summary>
+Public Class UtilitariosTests
+    Inherits TesteNaJanelaPrincipal
+
+    <Fact>
+    Sub CompactarArquivo_GzipAoLadoDoArquivoEscolhido()
+        Dim original = Path.Combine(pasta, "lote01.txt")
+        File.WriteAllText(original, "RPS1 conteúdo" & vbCrLf & New String("x"c, 5000))
+        Menu("CompactarArquivo")
+        Dim frm = Formularios.FrmCompactaArquivo
+        EscolherArquivo(frm.OpenFileDialog1, original, Sub() Chamar(frm, "Cmd_Caminho_Click"))
+        Assert.Equal({"Sucesso na compactação do arquivo!"}, ComMensagens(Sub() Chamar(frm, "BtnCompactar_Click")))
+        Using gz As New GZipStream(File.OpenRead(Path.Combine(pasta, "lote01.RPS")), CompressionMode.Decompress), copia As New MemoryStream
+            gz.CopyTo(copia)
+            Assert.Equal(File.ReadAllBytes(original), copia.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub CopiaDeSeguranca_CopiaOBanco()
+        Menu("CópiaDeSegurança")
+        Formularios.FrmCopiaSeguranca.Txt_Caminho.Text = pasta
+        Dim mensagens = Salvar()
+        Dim copia = Directory.GetFiles(pasta).Single()
+        Assert.Matches("^RPS_\d{14}\.BKP$", Path.GetFileName(copia))
+        Assert.Equal({"Cópia de Segurança salva em " & pasta & "\" & Path.GetFileName(copia)}, mensagens)
+        Assert.Equal(File.ReadAllBytes(ArquivoBanco), File.ReadAllBytes(copia))
+    End Sub
+End Class
