@@ -72,7 +72,7 @@ Public Class FrmCadLogin
         strCnpj = FrmLogin.MskCnpj.Text
         strCodCadBic = FrmLogin.TxtCodCadBic.Text
 
-        objCont.Alterar(strCodCadBic, txtIncEstadual.Text, txtRazaoSocial.Text, strCnpj, txtCidade.Text, cmbEstado.Text, txtEndereco.Text, txtBairro.Text, mskCep.Text, txtEmail.Text, TxtSenha.Text, strCodAtiPrc)
+        objCont.Alterar(strCodCadBic, txtIncEstadual.Text, txtRazaoSocial.Text, strCnpj, txtCidade.Text, cmbEstado.Text, txtEndereco.Text, txtBairro.Text, mskCep.Text, txtEmail.Text, TxtSenha.Text, IIf(IsNumeric(strCodAtiPrc), strCodAtiPrc, Nothing))
         HabilitaCampos()
 
         CarregarLista()
@@ -187,8 +187,8 @@ Public Class FrmCadLogin
             txtBairro.Text = dtCont.Rows(0)(8).ToString
             mskCep.Text = dtCont.Rows(0)(9).ToString
             txtEmail.Text = dtCont.Rows(0)(10).ToString
-            Txt_CodAti.Text = FormataAtividade(dtCont.Rows(0)("CodAtiPrc"))
-            cmbDescAtividade.SelectedValue = dtCont.Rows(0)("CodAtiPrc").ToString
+            Txt_CodAti.Text = If(IsDBNull(dtCont.Rows(0)("CodAtiPrc")), "", FormataAtividade(dtCont.Rows(0)("CodAtiPrc")))
+            cmbDescAtividade.SelectedValue = dtCont.Rows(0)("CodAtiPrc")
             TxtSenha.Text = dtCont.Rows(0)(11).ToString
             TxtConfSenha.Text = dtCont.Rows(0)(11).ToString
 
@@ -245,10 +245,10 @@ Public Class FrmCadLogin
         Dim intTmp As Integer
         Dim dtCAtividade As DataTable
 
-        intTmp = Val(Txt_CodAti.Text)
+        intTmp = Val(FormataSomenteNumerosDeZero_a_Nove(Txt_CodAti.Text))
         dtCAtividade = objRps.BuscarAti(intTmp, "")
         If dtCAtividade.Rows.Count > 0 Then
-            cmbDescAtividade.SelectedValue = dtCAtividade.Rows(0)("CodAti").ToString
+            cmbDescAtividade.SelectedValue = dtCAtividade.Rows(0)("CodAti")
         Else
             cmbDescAtividade.SelectedIndex = -1
         End If

@@ -11,7 +11,7 @@ Public Class Usuario
         Dim cmd As New FirebirdSql.Data.FirebirdClient.FbCommand
         Dim da As New FirebirdSql.Data.FirebirdClient.FbDataAdapter
 
-        cmd.CommandText = "Select CodUsr From TbUsr Where CodUsr = @CodUsr"
+        cmd.CommandText = "Select CodUsr From TbUsr Where CodUsr = @CodUsr and CodCadBic = @CodCadBic"
         cmd.Parameters.Add("@CodUsr", CodUsr)
         cmd.Parameters.Add("@CodCadBic", CodCadbic)
         cmd.Connection = cn

@@ -95,7 +95,7 @@ Public Class frmCadEmpresa
             Txt_CodAti.Text = tabela.Rows(0)("CodAtiPrc").ToString
             ' Setting SelectedValue raises SelectedIndexChanged, which can rewrite Txt_CodAti with
             ' the formatted code.
-            cmbDescAtividade.SelectedValue = tabela.Rows(0)("CodAtiPrc").ToString
+            cmbDescAtividade.SelectedValue = tabela.Rows(0)("CodAtiPrc")
             txtSenha.Text = tabela.Rows(0)(11).ToString
             ' The confirmation is prefilled with the stored password so a save without touching
             ' either box passes the match check.
@@ -296,7 +296,7 @@ Public Class frmCadEmpresa
         tabela = objRps.BuscarAti(CStr(cod), "")
 
         If tabela.Rows.Count > 0 Then
-            cmbDescAtividade.SelectedValue = tabela.Rows(0)("CodAti").ToString
+            cmbDescAtividade.SelectedValue = tabela.Rows(0)("CodAti")
         Else
             cmbDescAtividade.SelectedIndex = -1
         End If
