@@ -62,6 +62,8 @@ Friend Module Apoio
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        ' Messages left behind by the disposed windows would otherwise end the next test's first message box at once.
+        Application.DoEvents()
     End Sub
 
     ''' <summary>Calls a form's (usually private) handler or method by name.</summary>

@@ -23,8 +23,6 @@ Public Class CadastroLoginTests
 
     Public Sub New()
         FecharFormularios()
-        ' Handles left behind by the last test's windows would end this test's first message box at once.
-        Application.DoEvents()
         LimparBanco()
         CriarAtividades()
     End Sub
@@ -114,7 +112,6 @@ Public Class CadastroTests
 
     Public Sub New()
         FecharFormularios()
-        Application.DoEvents()
         LimparBanco()
         CriarAtividades()
         CriarEmpresa("123456", "11222333000181", "EMPRESA UM", "senha1")
