@@ -85,7 +85,7 @@ Partial Public Class frmEmissaoRPS
             txtAlqCSLL.Text = 0
             txtAlqINSS.Text = 0
             'Tipo Tributação
-            CmbRetido.SelectedValue = 0
+            CmbRetido.SelectedValue = "0"
         Else
             ' Rates are shown with four decimals, so 0.65 becomes "0.6500".
             txtAlqPIS.Text = Format(CDec(dtConfig.Rows(0)("AlqPIS").ToString), "#0.0000")
@@ -125,7 +125,7 @@ Partial Public Class frmEmissaoRPS
             ' With no main activity the combo is cleared and viAtividadeContribuinte keeps its
             ' previous value.
             If Not IsDBNull(dt.Rows(i)("CodAtiPrc")) Then
-                cmbDescAtividade.SelectedValue = dt.Rows(i)("CodAtiPrc").ToString
+                cmbDescAtividade.SelectedValue = dt.Rows(i)("CodAtiPrc")
                 viAtividadeContribuinte = CInt(dt.Rows(i)("CodAtiPrc").ToString)
             Else
                 cmbDescAtividade.SelectedIndex = -1

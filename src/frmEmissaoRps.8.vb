@@ -159,6 +159,8 @@ Partial Public Class frmEmissaoRPS
         DesabilitaCancelamento()
 
         Msk_NumRps.Enabled = True
+        BtnImprimir.Enabled = True
+        operacao = ""
 
         ' A zero activity means the contributor has no default, so the previous selection is kept.
         ' SelectedIndex is set to -1 first so that assigning SelectedValue always changes the
@@ -489,6 +491,70 @@ Partial Public Class frmEmissaoRPS
     End Sub
 
     ''' <summary>
+    ''' Loads the company's RPS typed in Msk_NumRps and shows it locked, as an alteration: only the
+    ''' observation stays editable. The combos are filled first, because their change handlers
+    ''' overwrite the rate, the deduction and the totals. An RPS the city already returned is
+    ''' neither changed nor cancelled.
+    ''' </summary>
+    Private Sub BuscarRPS()
+        Dim dt As DataTable = RPS.Buscar(MdiPrincipal.CodCadBic, Val(Msk_NumRps.Text))
+        If dt.Rows.Count = 0 Then
+            MsgBox("RPS não encontrada!", MsgBoxStyle.Information, "RPS Eletrônico")
+            CancelarCampos()
+            Exit Sub
+        End If
+        Dim r As DataRow = dt.Rows(0)
+        operacao = "Alteracao"
+        cmbDescAtividade.SelectedValue = r("CodAti")
+        ' The inverse of SalvarMovRPS: with no TipRec, IssRet holds the tax regime.
+        cmbTipRec.SelectedIndex = If(IsDBNull(r("TipRec")), 0, Array.IndexOf({0, 1, 5, 13}, CInt(r("IssRet"))))
+        CmbRetido.SelectedValue = If(IsDBNull(r("TipRec")), r("IssRet"), r("TipRec")).ToString
+        cmbTipDoc.SelectedIndex = r("TipDocTmd")
+        MskDocumento.Text = r("NumDocTmd").ToString
+        Cmb_Nome.Text = r("NomTmd").ToString
+        txtEndereco.Text = r("DesEndTmd").ToString
+        txtCidade.Text = r("NomCidTmd").ToString
+        cmbEstado.Text = r("CodEstTmd").ToString
+        txtBairro.Text = r("NomBaiTmd").ToString
+        mskCep.Text = Format(r("CepTmd"), "00000000")
+        mskTlfTmd.Text = r("TlfTmd").ToString
+        txtEmlTmd.Text = r("EmlTmd").ToString
+        txtInsMun.Text = r("InsMunTmd").ToString
+        txtInsEst.Text = r("InsEstTmd").ToString
+        For Each item As DataRow In RPS.BuscarItens(MdiPrincipal.CodCadBic, r("NumNotRps")).Rows
+            Dim n As String = Format(item("NumIte"), "00")
+            Controls.Find("txtServico" & n, True)(0).Text = item("DesSvc").ToString
+            Controls.Find("txtQde" & n, True)(0).Text = Format(item("QdeSvc"), "#0.00")
+            Controls.Find("txtValorUnit" & n, True)(0).Text = Format(item("VlrUnt"), "#0.00")
+            Controls.Find("txtValorTot" & n, True)(0).Text = Format(item("QdeSvc") * item("VlrUnt"), "#0.00")
+        Next
+        TxtTotServico.Text = SomarTotServicos()
+        CmbAliquota.Text = Format(r("PerAlq"), "#0.00")
+        txtDeducao.Text = Format(r("VlrDed"), "#0.00")
+        txtDesconto.Text = Format(r("VlrDsc"), "#0.00")
+        txtVlrPIS.Text = Format(r("VlrPIS"), "#0.00")
+        txtVlrCOFINS.Text = Format(r("VlrCOFINS"), "#0.00")
+        txtVlrINSS.Text = Format(r("VlrINSS"), "#0.00")
+        txtVlrIR.Text = Format(r("VlrIR"), "#0.00")
+        txtVlrCSLL.Text = Format(r("VlrCSLL"), "#0.00")
+        txtVlrOtrRtn.Text = Format(r("VlrOtrRtn"), "#0.00")
+        txtDesOtrRtn.Text = r("DesOtrRtn").ToString
+        txtObs.Text = r("Obs").ToString
+        Msk_Emissao.Text = Format(r("DatEmsRps"), "dd/MM/yyyy")
+        Txt_Motivo.Text = r("DesMotCan").ToString
+        ' The ISS of this base first: the caller's retention total adds it when retained.
+        txtBaseCalc.Text = CalBaseCalc()
+        CalculaValorISSQN()
+        DesabilitaCampos()
+        Msk_NumRps.Enabled = False
+        Dim retornada As Boolean = r("NroRpsRetorno") <> 0
+        txtObs.Enabled = Not retornada
+        BtnImprimir.Enabled = Not retornada
+        Cmd_Cancelar.Enabled = Not retornada
+        If retornada Then MsgBox("RPS já retornada pela prefeitura: não pode ser alterada nem cancelada.", MsgBoxStyle.Information, "RPS Eletrônico")
+    End Sub
+
+    ''' <summary>
     ''' Opening the customer list wipes the typed name and all customer fields. This keeps the data
     ''' of a previously chosen customer from mixing with the next pick.
     ''' </summary>
@@ -631,7 +697,7 @@ Partial Public Class frmEmissaoRPS
         Dim DtaSource As DataTable = objRps.BuscarAti(CStr(CDI), "")
 
         If DtaSource.Rows.Count > 0 Then
-            cmbDescAtividade.SelectedValue = DtaSource.Rows(0).Item("CodAti").ToString
+            cmbDescAtividade.SelectedValue = DtaSource.Rows(0).Item("CodAti")
         Else
             cmbDescAtividade.SelectedIndex = -1
         End If

@@ -1,4 +1,0 @@
-Partial Public Class frmEmissaoRPS
-    Private Sub BuscarRPS()
-    End Sub
-End Class
