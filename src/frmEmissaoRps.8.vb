@@ -699,6 +699,8 @@ Partial Public Class frmEmissaoRPS
         If DtaSource.Rows.Count > 0 Then
             cmbDescAtividade.SelectedValue = DtaSource.Rows(0).Item("CodAti")
         Else
+            ' Under Mono a bound combo first falls back to its first item; the second -1 clears it.
+            cmbDescAtividade.SelectedIndex = -1
             cmbDescAtividade.SelectedIndex = -1
         End If
         LiberaCampoDeducao()
