@@ -23,29 +23,27 @@ Friend Module Apoio
     Friend Sub Executar(ByVal sql As String, ByVal ParamArray valores() As Object)
         Using cn = Conexao()
             cn.Open()
-            Using cmd As New FbCommand(sql, cn)
-                For i = 0 To valores.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valores(i))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
+            Comando(cn, sql, valores).ExecuteNonQuery()
         End Using
     End Sub
 
     Friend Function Consultar(ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
         Using cn = Conexao()
             cn.Open()
-            Using cmd As New FbCommand(sql, cn)
-                For i = 0 To valores.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valores(i))
-                Next
-                Dim dt As New DataTable
-                Using da As New FbDataAdapter(cmd)
-                    da.Fill(dt)
-                End Using
-                Return dt
+            Dim dt As New DataTable
+            Using da As New FbDataAdapter(Comando(cn, sql, valores))
+                da.Fill(dt)
             End Using
+            Return dt
         End Using
+    End Function
+
+    Private Function Comando(ByVal cn As FbConnection, ByVal sql As String, ByVal valores() As Object) As FbCommand
+        Dim cmd As New FbCommand(sql, cn)
+        For i = 0 To valores.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, valores(i))
+        Next
+        Return cmd
     End Function
 
     ''' <summary>Empties every table but the version, so that each test starts from its own rows.</summary>

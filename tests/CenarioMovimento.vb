@@ -73,9 +73,4 @@ Public MustInherit Class TesteNaJanelaPrincipal
     Protected Function Menu(ByVal item As String) As List(Of String)
         Return ComMensagens(Sub() Chamar(mdi, item & "ToolStripMenuItem_Click"))
     End Function
-
-    ''' <summary>Clicks Salvar on the main window's tool bar; returns the messages shown.</summary>
-    Protected Function Salvar() As List(Of String)
-        Return ComMensagens(Sub() Chamar(mdi, "TlsSalvar_Click", mdi.TlsSalvar, EventArgs.Empty))
-    End Function
 End Class

@@ -12,7 +12,7 @@ Public Class ComunicacaoTests
         frm.Txt_Caminho.Text = pasta
         frm.Txt_Ano.Text = ano
         frm.Cmb_Mes.SelectedIndex = mes - 1
-        Return Salvar()
+        Return Salvar(mdi)
     End Function
 
     Private Function Linhas(ByVal arquivo As String) As String()

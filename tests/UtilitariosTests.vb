@@ -23,7 +23,7 @@ Public Class UtilitariosTests
     Sub CopiaDeSeguranca_CopiaOBanco()
         Menu("CópiaDeSegurança")
         Formularios.FrmCopiaSeguranca.Txt_Caminho.Text = pasta
-        Dim mensagens = Salvar()
+        Dim mensagens = Salvar(mdi)
         Dim copia = Directory.GetFiles(pasta).Single()
         Assert.Matches("^RPS_\d{14}\.BKP$", Path.GetFileName(copia))
         Assert.Equal({"Cópia de Segurança salva em " & pasta & "\" & Path.GetFileName(copia)}, mensagens)
