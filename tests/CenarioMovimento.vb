@@ -26,6 +26,8 @@ Friend Module CenarioMovimento
 
     ''' <summary>Runs an action while the given file dialog, once it opens, is answered with the file, as a user types it and presses Open.</summary>
     Friend Sub EscolherArquivo(ByVal dialogo As FileDialog, ByVal arquivo As String, ByVal acao As Action)
+        ' Opened in the file's folder: the folder Mono's dialog remembers from an earlier run may be gone.
+        dialogo.InitialDirectory = IO.Path.GetDirectoryName(arquivo)
         Dim interno = Function(nome As String)
                           Dim t = dialogo.GetType()
                           Do While t.GetField(nome, BindingFlags.Instance Or BindingFlags.NonPublic) Is Nothing
