@@ -19,12 +19,10 @@ Public Class JanelasFilhasTests
         Dim registrar As Threading.ThreadExceptionEventHandler = Sub(s, e) erros.Add(e.Exception)
         AddHandler Application.ThreadException, registrar
         Try
-            For Each item In {"EmpresaToolStripMenuItem", "TomadorToolStripMenuItem", "UsuarioToolStripMenuItem", "ConfiguraçãoToolStripMenuItem",
-                              "EmitirRPSToolStripMenuItem", "RelaçãoDeRPSToolStripMenuItem", "GerarArquivoDeRPSToolStripMenuItem",
-                              "NFEOffLineToolStripMenuItem", "RetornoRPSToolStripMenuItem", "CompactarArquivoToolStripMenuItem", "CópiaDeSegurançaToolStripMenuItem"}
+            For Each item In {"Empresa", "Tomador", "Usuario", "Configuração", "EmitirRPS", "RelaçãoDeRPS", "GerarArquivoDeRPS",
+                              "NFEOffLine", "RetornoRPS", "CompactarArquivo", "CópiaDeSegurança"}
                 For Each modo In {"X", "Deactivate", "Fechar"}
-                    ComMensagens(Sub() Chamar(mdi, item & "_Click"))
-                    Dim filho = mdi.ActiveMdiChild
+                    Dim filho = Abrir(mdi, item)
                     Assert.False(mdi.CadastroToolStripMenuItem.Visible)
                     ComMensagens(Sub()
                                      Select Case modo
