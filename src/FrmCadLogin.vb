@@ -185,7 +185,7 @@ Public Class FrmCadLogin
             cmbEstado.Text = dtCont.Rows(0)(6).ToString
             txtEndereco.Text = dtCont.Rows(0)(7).ToString
             txtBairro.Text = dtCont.Rows(0)(8).ToString
-            mskCep.Text = dtCont.Rows(0)(9).ToString
+            mskCep.Text = Format(dtCont.Rows(0)(9), "00000000")
             txtEmail.Text = dtCont.Rows(0)(10).ToString
             Txt_CodAti.Text = If(IsDBNull(dtCont.Rows(0)("CodAtiPrc")), "", FormataAtividade(dtCont.Rows(0)("CodAtiPrc")))
             cmbDescAtividade.SelectedValue = dtCont.Rows(0)("CodAtiPrc")

@@ -90,7 +90,7 @@ Public Class frmCadEmpresa
             cmbEstado.Text = tabela.Rows(0)(6).ToString
             txtEndereco.Text = tabela.Rows(0)(7).ToString
             txtBairro.Text = tabela.Rows(0)(8).ToString
-            mskCep.Text = tabela.Rows(0)(9).ToString
+            mskCep.Text = Format(tabela.Rows(0)(9), "00000000")
             txtEmail.Text = tabela.Rows(0)(10).ToString
             Txt_CodAti.Text = tabela.Rows(0)("CodAtiPrc").ToString
             ' Setting SelectedValue raises SelectedIndexChanged, which can rewrite Txt_CodAti with

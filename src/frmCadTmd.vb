@@ -229,7 +229,7 @@ Public Class frmCadTmd
         Else
 
             ' A leading zero in the CEP is lost in the conversion. For example, "01310100" becomes
-            ' 1310100.
+            ' 1310100, and every screen that shows it pads it back to eight digits.
             cep = mskCep.Text
 
         End If
@@ -323,7 +323,7 @@ Public Class frmCadTmd
             Me.txtBairro.Text = dTable.Rows(tmd)(7).ToString
             ' Column 8 holds the numeric CEP. A value of 0 means none was given.
             If dTable.Rows(tmd)(8).ToString > 0 Then
-                Me.mskCep.Text = dTable.Rows(tmd)(8).ToString
+                Me.mskCep.Text = Format(dTable.Rows(tmd)(8), "00000000")
             Else
                 Me.mskCep.Text = ""
             End If
@@ -416,7 +416,7 @@ Public Class frmCadTmd
             Me.cmbEstado.Text = dTable.Rows(0)(6).ToString
             Me.txtBairro.Text = dTable.Rows(0)(7).ToString
             If dTable.Rows(0)(8).ToString > 0 Then
-                Me.mskCep.Text = dTable.Rows(0)(8).ToString
+                Me.mskCep.Text = Format(dTable.Rows(0)(8), "00000000")
             Else
                 Me.mskCep.Text = ""
             End If

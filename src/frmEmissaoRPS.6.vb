@@ -50,7 +50,7 @@ Partial Public Class frmEmissaoRPS
             txtCidade.Text = dt.Rows(i)(5).ToString
             cmbEstado.Text = dt.Rows(i)(6).ToString
             txtBairro.Text = dt.Rows(i)(7).ToString
-            mskCep.Text = dt.Rows(i)(8).ToString
+            mskCep.Text = Format(dt.Rows(i)(8), "00000000")
             mskTlfTmd.Text = dt.Rows(i)(12).ToString
             txtEmlTmd.Text = dt.Rows(i)(9).ToString
             txtInsMun.Text = dt.Rows(i)(10).ToString
@@ -118,7 +118,7 @@ Partial Public Class frmEmissaoRPS
             Lbl_Estado.Text = dt.Rows(i)(6).ToString
             Lbl_Endereco.Text = dt.Rows(i)(7).ToString
             Lbl_Bairro.Text = dt.Rows(i)(8).ToString
-            Dim mesCep As String = dt.Rows(i)(9).ToString
+            Dim mesCep As String = Format(dt.Rows(i)(9), "00000000")
             ' The postal code is split 2-3-3, so "12345678" becomes "12.345-678".
             Lbl_CEP.Text = Mid(mesCep, 1, 2) & "." & Mid(mesCep, 3, 3) & "-" & Mid(mesCep, 6, 3)
             Lbl_Email.Text = dt.Rows(i)(10).ToString
@@ -284,7 +284,7 @@ Partial Public Class frmEmissaoRPS
             txtCidade.Text = dt.Rows(0)(5).ToString
             cmbEstado.Text = dt.Rows(0)(6).ToString
             txtBairro.Text = dt.Rows(0)(7).ToString
-            mskCep.Text = dt.Rows(0)(8).ToString
+            mskCep.Text = Format(dt.Rows(0)(8), "00000000")
             txtEmlTmd.Text = dt.Rows(0)(9).ToString
             txtInsMun.Text = dt.Rows(0)(10).ToString
             txtInsEst.Text = dt.Rows(0)(11).ToString

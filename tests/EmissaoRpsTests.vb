@@ -94,6 +94,19 @@ Public Class EmissaoRpsTests
     End Sub
 
     <Fact>
+    Sub Emitir_TomadorComCepIniciadoEmZero_MostraOitoDigitosEGravaSemRedigitar()
+        Executar("INSERT INTO TBTMD (CodCadBic, NumDocTmd, NomTmd, TipDocTmd, DesEndTmd, NomCidTmd, CodEstTmd, NomBaiTmd, CepTmd) " &
+                 "VALUES ('123456', '06990590000123', 'CLIENTE X', 1, 'RUA B, 2', 'SANTOS', 'SP', 'PRAIA', 1310100)")
+        Dim f = AbrirEmissao()
+        Preencher(f)
+        f.mskCep.Text = ""
+        Chamar(f, "MskDocumento_LostFocus")
+        Assert.Equal("01310100", f.mskCep.Text)
+        Assert.Equal({"Registro alterado com sucesso!"}, Emitir(f))
+        Assert.Equal(1310100, Consultar("SELECT CepTmd FROM TBMOVRPS").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Sub Emitir_SemNomeSemAtividadeOuSemNumeroLivre_NaoGrava()
         Dim f = AbrirEmissao()
         Preencher(f)
