@@ -157,9 +157,7 @@ Public Class FrmGeraArqRps
         MenuGeraArqRps.HabilitarBotoes(False, False, False, False, False)
 
         ' Under Mono a closing child raises Deactivate again: Fechar runs once, and closes only a form not already closing.
-
         RemoveHandler Deactivate, AddressOf FrmGeraArqRps_Deactivate
-
         If Visible Then Me.Close()
     End Sub
 
