@@ -23,10 +23,18 @@ Public Class UtilitariosTests
     Sub CopiaDeSeguranca_CopiaOBanco()
         Menu("CópiaDeSegurança")
         Formularios.FrmCopiaSeguranca.Txt_Caminho.Text = pasta
-        Dim mensagens = Salvar(mdi)
-        Dim copia = Directory.GetFiles(pasta).Single()
-        Assert.Matches("^RPS_\d{14}\.BKP$", Path.GetFileName(copia))
-        Assert.Equal({"Cópia de Segurança salva em " & pasta & "\" & Path.GetFileName(copia)}, mensagens)
-        Assert.Equal(File.ReadAllBytes(ArquivoBanco), File.ReadAllBytes(copia))
+        ' The server rewrites pages of an open database at any moment: shut it, so that file and copy can be compared.
+        FirebirdSql.Data.FirebirdClient.FbConnection.ClearAllPools()
+        Dim servidor As New FirebirdSql.Data.Services.FbConfiguration(Conexao().ConnectionString)
+        servidor.DatabaseShutdown(FirebirdSql.Data.Services.FbShutdownMode.Forced, 0)
+        Try
+            Dim mensagens = Salvar(mdi)
+            Dim copia = Directory.GetFiles(pasta).Single()
+            Assert.Matches("^RPS_\d{14}\.BKP$", Path.GetFileName(copia))
+            Assert.Equal({"Cópia de Segurança salva em " & pasta & "\" & Path.GetFileName(copia)}, mensagens)
+            Assert.Equal(File.ReadAllBytes(ArquivoBanco), File.ReadAllBytes(copia))
+        Finally
+            servidor.DatabaseOnline()
+        End Try
     End Sub
 End Class
