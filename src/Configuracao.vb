@@ -80,6 +80,9 @@ Public Class Configuracao
             Return 1
         Catch ex As FbException
             MsgBox(ex.Message, vbCritical, "RPS Eletrônico")
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
             Return 0
         End Try
     End Function
