@@ -167,6 +167,9 @@ Public Class Contribuinte
             Return 1
         Catch ex As FbException
             MsgBox(ex.Message)
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
             Return 0
         End Try
     End Function
@@ -249,10 +252,16 @@ Public Class Contribuinte
         cmd.Parameters.Add("@CodCadBic", CodCadBic)
 
         cmd.Connection = cn
-        cn.Open()
-        da.UpdateCommand = cmd
-        da.UpdateCommand.ExecuteNonQuery()
-        cn.Close()
+        Try
+            cn.Open()
+            da.UpdateCommand = cmd
+            da.UpdateCommand.ExecuteNonQuery()
+            cn.Close()
+        Finally
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+        End Try
         Return ""
     End Function
 
