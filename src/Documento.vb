@@ -15,9 +15,9 @@ Public Class Documento
             P4 = 0
             For cont = 1 To 7
                 P1 = Val(Mid(cgc, cont, 1))
-                ' The doubling depends on the digit's value, not its position; a two-digit result
+                ' The doubling depends on the digit's position, not its value; a two-digit result
                 ' is summed digit by digit, so 7 gives 14, which counts as 5.
-                If P1 Mod 2 <> 0 Then P1 = P1 * 2
+                If cont Mod 2 <> 0 Then P1 = P1 * 2
                 If P1 > 9 Then
                     P2 = P2 + Int(P1 / 10) + P1 Mod 10
                 Else
@@ -76,7 +76,7 @@ Public Class Documento
 
         CPF = Replace(Replace(Replace(CPF, ".", ""), "-", ""), "_", "")
 
-        If Not Len(CPF) = 11 Or CPF = "11111111111" Or CPF = "22222222222" Or CPF = "33333333333" Or CPF = "44444444444" Or CPF = "55555555555" Or CPF = "66666666666" Or CPF = "77777777777" Or CPF = "88888888888" Or CPF = "99999999999" Then Return False
+        If Not Len(CPF) = 11 Or CPF = "00000000000" Or CPF = "11111111111" Or CPF = "22222222222" Or CPF = "33333333333" Or CPF = "44444444444" Or CPF = "55555555555" Or CPF = "66666666666" Or CPF = "77777777777" Or CPF = "88888888888" Or CPF = "99999999999" Then Return False
 
         Dim cont As Integer
         Dim Mult As Integer
