@@ -115,7 +115,6 @@ Public Class FrmCadLogin
             .Items.Add("DF")
             .Items.Add("ES")
             .Items.Add("GO")
-            .Items.Add("IA")
             .Items.Add("MA")
             .Items.Add("MG")
             .Items.Add("MS")
@@ -150,7 +149,7 @@ Public Class FrmCadLogin
 
 
         If dtLista.Rows.Count = 0 Then
-            TxtSenha.Enabled = False
+            FrmLogin.TxtSenha.Enabled = False
             Exit Sub
         Else
             FrmLogin.LstWEmpresas.Clear()
