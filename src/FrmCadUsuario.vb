@@ -140,12 +140,13 @@ Public Class FrmCadUsuario
             Exit Sub
         End If
 
+        Dim vlCodAtual As String = cmbCodUsr.Text
         cmbCodUsr.Items.Clear()
         For item As Integer = 0 To dtUsuario.Rows.Count - 1
             cmbCodUsr.Items.Add(dtUsuario.Rows(item)("CodUsr").ToString.Trim)
         Next
 
-        cmbCodUsr.SelectedIndex = 0
+        cmbCodUsr.Text = vlCodAtual
     End Sub
 
     Private Sub BuscarDadosUsuario(ByVal pCodUsr As String)
@@ -154,6 +155,11 @@ Public Class FrmCadUsuario
 
         dtUsuario = oUsuario.Buscar(MdiPrincipal.CodCadBic, pCodUsr)
         If dtUsuario.Rows.Count = 0 Then
+            txtNomUsr.Text = ""
+            txtPwdUsr.Text = ""
+            txtPwdUsrConfirmacao.Text = ""
+            rbAtivo.Checked = False
+            rbInativo.Checked = False
             Exit Sub
         End If
 
@@ -179,6 +185,7 @@ Public Class FrmCadUsuario
         If Not vbFlag And Not cmbCodUsr.Text.Trim = "" Then
             BuscarDadosUsuario(cmbCodUsr.Text.Trim)
         End If
+        vbFlag = False
     End Sub
 
     Private Sub cmbCodUsr_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCodUsr.SelectionChangeCommitted
