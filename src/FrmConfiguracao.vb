@@ -185,6 +185,14 @@ Public Class FrmConfiguracao
 
         Dim objConfiguracao As New Configuracao
 
+        For Each txt As TextBox In New TextBox() {txtAlqPIS, txtAlqCOFINS, txtAlqIR, txtAlqCSLL, txtAlqINSS}
+            If txt.Text <> "" AndAlso Not IsNumeric(txt.Text) Then
+                MsgBox("Alíquota inválida.", MsgBoxStyle.Information, "RPS Eletrônico")
+                txt.Focus()
+                Exit Sub
+            End If
+        Next
+
         If ConsistirDados() = False Then Exit Sub
 
         ' Empty boxes are saved as 0. PIS is passed as Double and the other rates as Decimal.
