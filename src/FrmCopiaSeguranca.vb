@@ -93,9 +93,9 @@ Public Class FrmCopiaSeguranca
             MsgBox("Cópia de Segurança salva em " & Txt_Caminho.Text & "\" & NomeArquivo, MsgBoxStyle.Information, "Cópia de Segurança")
 
         Catch ex As Exception
-            ' End terminates the whole application after any copy failure, not just this form.
+            ' Any copy failure is reported and the routine returns, leaving the form open.
             MsgBox("Erro ao fazer cópia de segurança." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Atenção")
-            End
+            Exit Sub
         Finally
             ' O cursor do mouse volta ao normal
             Me.Cursor = Cursors.Default
