@@ -96,7 +96,7 @@ Partial Public Class frmEmissaoRPS
 
     Private Sub CalculaRetencoesFederais()
         ' Every rate field must hold a number, because CDec throws on blank text. A base of zero
-        ' or less leaves all five amounts unchanged.
+        ' or less sets all five amounts to zero.
         If CDec(txtBCRet.Text) > 0 Then
             ' A zero rate leaves the earlier amount in place rather than clearing it. With "#.00",
             ' an amount under one shows no leading zero. For example, a 100,00 base at 0,65% gives
@@ -106,6 +106,12 @@ Partial Public Class frmEmissaoRPS
             If CDec(txtAlqIR.Text) <> 0 Then txtVlrIR.Text = Format(CDec(txtBCRet.Text) * CDec(txtAlqIR.Text) / 100.0, "#.00")
             If CDec(txtAlqCSLL.Text) <> 0 Then txtVlrCSLL.Text = Format(CDec(txtBCRet.Text) * CDec(txtAlqCSLL.Text) / 100.0, "#.00")
             If CDec(txtAlqINSS.Text) <> 0 Then txtVlrINSS.Text = Format(CDec(txtBCRet.Text) * CDec(txtAlqINSS.Text) / 100.0, "#.00")
+        Else
+            txtVlrPIS.Text = "0,00"
+            txtVlrCOFINS.Text = "0,00"
+            txtVlrIR.Text = "0,00"
+            txtVlrCSLL.Text = "0,00"
+            txtVlrINSS.Text = "0,00"
         End If
     End Sub
 
