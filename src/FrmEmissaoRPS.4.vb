@@ -26,6 +26,12 @@ Partial Public Class frmEmissaoRPS
         End If
 
         codati = ClsApoio.FormataSomenteNumerosDeZero_a_Nove(Txt_CodAti.Text)
+        If CmbAliquota.Text.Trim = "" Or Not IsNumeric(CmbAliquota.Text) Then
+            MsgBox("Informe uma alíquota válida!", MsgBoxStyle.Information, "Rps Eletrônico")
+            FlgCan = True
+            Exit Sub
+        End If
+
         vldAliquota = FormatNumber(CmbAliquota.Text, 2)
 
         If vldAliquota < 0 Or vldAliquota > 10 Then
