@@ -96,9 +96,9 @@ Public Class FrmGeraArqRps
         ElseIf (mes = 4) Or (mes = 6) Or (mes = 9) Or (mes = 11) Then
             datafim = CDate("30" & "." & Cmb_Mes.SelectedIndex + 1 & "." & Txt_Ano.Text)
         Else
-            ' Any year divisible by 4 gets 29 February, e.g. 2024 gives 29.2.2024 and 2023 gives
+            ' Leap years get 29 February, e.g. 2024 gives 29.2.2024 and 2023 gives
             ' 28.2.2023.
-            If (Val(Txt_Ano.Text) Mod 4) = 0 Then
+            If DateTime.IsLeapYear(CInt(Val(Txt_Ano.Text))) Then
                 datafim = CDate("29" & "." & Cmb_Mes.SelectedIndex + 1 & "." & Txt_Ano.Text)
             Else
                 datafim = CDate("28" & "." & Cmb_Mes.SelectedIndex + 1 & "." & Txt_Ano.Text)
