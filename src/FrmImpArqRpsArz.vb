@@ -213,7 +213,11 @@ Public Class FrmImpArqRpsArz
         '   Importar Arquivo.
         '----------------------------------------------------------------------------------------------------------------
         If MsgErroValidar = "" Then
-            Call ImportarAquivoTxtRpsArz(txtCaminho.Text, Inscricao)
+            Try
+                Call ImportarAquivoTxtRpsArz(txtCaminho.Text, Inscricao)
+            Catch
+                Exit Sub
+            End Try
 
             MsgBox("Arquivo processado com sucesso.", MsgBoxStyle.Information, "RPS Eletrônico")
 
@@ -421,6 +425,7 @@ Public Class FrmImpArqRpsArz
             MsgBox("Erro" & Chr(13) & ex.Message, MsgBoxStyle.Information, "RPS Eletrônico")
 
             PrgsBarImp.Value = 0
+            Throw
         Finally
             ' The Finally releases the file on every path through the Try.
             FileReader.Close()
