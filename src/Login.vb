@@ -76,6 +76,8 @@ Public Class Login
         Catch ex As FbException
             MsgBox(ex.Message)
             Return False
+        Finally
+            cn.Close()
         End Try
     End Function
     Public Sub New()
