@@ -183,6 +183,7 @@ Public Class MdiPrincipal
         FrmRelacaoRPS.Left = 0
         FrmRelacaoRPS.Top = 0
         FrmRelacaoRPS.MenuArquivo.Visible = False
+        FrmRelacaoRPS.Text = "Relação de RPS"
         ' The report code is set after Show, so anything the form reads during its first Load sees
         ' the earlier value.
         FrmRelacaoRPS.CodigoRelatorio = 2
