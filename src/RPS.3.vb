@@ -455,6 +455,10 @@ Partial Public Class RPS
             ' Any failure, from the query, a field wider than its width, file access or
             ' compression, ends up here. The message is shown and the progress bar is reset to 0.
             MsgBox(ex.Message)
+            If Continua = True AndAlso Not pArq Is Nothing Then
+                pArq.Close()
+                IO.File.Delete(Caminho + "\" + NomeArquivo + Format(DatFim, "yyyyMM") + Format(ContArq, "_00") + ".RPST")
+            End If
             FrmGeraArqRps.ProgressBar1.Value = 0
             Return c
         End Try
