@@ -11,9 +11,12 @@ Partial Public Class RPS
         cmd.Connection = cn
 
         cn.Open()
-        da.UpdateCommand = cmd
-        da.UpdateCommand.ExecuteNonQuery()
-        cn.Close()
+        Try
+            da.UpdateCommand = cmd
+            da.UpdateCommand.ExecuteNonQuery()
+        Finally
+            cn.Close()
+        End Try
 
     End Sub
     Public Function SomenteNumerosDeZero_a_Nove(ByVal pCodCadBic As String) As String
