@@ -95,6 +95,7 @@ Partial Public Class RPS
 
         Catch ex As FbException
             MsgBox(ex.Message)
+            If cn.State = ConnectionState.Open Then cn.Close()
             AlterarRPS = 0
         End Try
 
@@ -232,6 +233,7 @@ Partial Public Class RPS
 
         Catch ex As FbException
             MsgBox(ex.Message)
+            If cn.State = ConnectionState.Open Then cn.Close()
             IncluirRPS = 0
         End Try
     End Function
@@ -272,6 +274,7 @@ Partial Public Class RPS
 
         Catch ex As FbException
             MsgBox(ex.Message)
+            If cn.State = ConnectionState.Open Then cn.Close()
             Cancelar = 0
         End Try
     End Function
