@@ -53,6 +53,8 @@ Partial Public Class RPS
             ' On a database error the code is reported as already present, so a caller that skips
             ' existing codes also skips on failure.
             ExisteCodigoVerificacaoRpsArz = True
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -79,6 +81,8 @@ Partial Public Class RPS
         Catch ex As FirebirdSql.Data.FirebirdClient.FbException
             ' As above, a database error counts as "exists".
             ExisteChaveRpsArz = True
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -134,6 +138,8 @@ Partial Public Class RPS
             Return CodVer
         Catch ex As FirebirdSql.Data.FirebirdClient.FbException
             ExisteCodigoVerificacaoNumNotaAIDF = Nothing
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -161,6 +167,8 @@ Partial Public Class RPS
             MsgBox("Erro" & vbCr & ex.Message, MsgBoxStyle.Information, "RPS Eletrônico")
             ' Unlike the TbRpsArz checks, an error here returns False.
             ExisteChaveMovRPS = False
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -187,6 +195,8 @@ Partial Public Class RPS
         Catch ex As FirebirdSql.Data.FirebirdClient.FbException
             MsgBox("Erro" & vbCr & ex.Message, MsgBoxStyle.Information, "RPS Eletrônico")
             ExisteChaveRetRPS = 0
+        Finally
+            cn.Close()
         End Try
     End Function
 
@@ -275,6 +285,8 @@ Partial Public Class RPS
 
         Catch ex As FirebirdSql.Data.FirebirdClient.FbException
             Return 0
+        Finally
+            cn.Close()
         End Try
 
     End Function
@@ -305,6 +317,8 @@ Partial Public Class RPS
         Catch ex As FirebirdSql.Data.FirebirdClient.FbException
             ' A database error gives a fixed date instead of throwing.
             Return "2003-12-31"
+        Finally
+            cn.Close()
         End Try
 
     End Function
