@@ -124,6 +124,9 @@ Public Class Tomador
 
         Catch myError As FirebirdSql.Data.FirebirdClient.FbException
             MsgBox(myError.Message)
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
             Return (0)
         End Try
 
