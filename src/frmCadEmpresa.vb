@@ -48,7 +48,6 @@ Public Class frmCadEmpresa
         A.Items.Add("DF")
         A.Items.Add("ES")
         A.Items.Add("GO")
-        A.Items.Add("IA")
         A.Items.Add("MA")
         A.Items.Add("MG")
         A.Items.Add("MS")
