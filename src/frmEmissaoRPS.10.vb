@@ -13,56 +13,56 @@ Partial Public Class frmEmissaoRPS
         ' Values use a comma as the decimal separator, as the rate list and the "0,00" defaults
         ' show. Parsing and formatting depend on the current culture agreeing with that.
         If IsNumeric(Me.txtQde17.Text) = True Then Me.txtQde17.Text = Format(CType(Me.txtQde17.Text, Decimal), "#0.00")
-        If Me.txtValorUnit17.Text <> "" And Me.txtQde17.Text <> "" Then Me.txtValorTot17.Text = Format(CType(Me.txtValorUnit17.Text, Decimal) * CType(Me.txtQde17.Text, Decimal), "#0.00") Else Me.txtValorTot17.Text = ""
+        If IsNumeric(Me.txtValorUnit17.Text) And IsNumeric(Me.txtQde17.Text) Then Me.txtValorTot17.Text = Format(CType(Me.txtValorUnit17.Text, Decimal) * CType(Me.txtQde17.Text, Decimal), "#0.00") Else Me.txtValorTot17.Text = ""
         EfetuaCalculos()
     End Sub
 
     Private Sub txtValorUnit17_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValorUnit17.LostFocus
         Me.txtValorUnit17.Text = RPS.SomenteNumerosDeZero_a_Nove_e_Virgula(txtValorUnit17.Text)
         If IsNumeric(Me.txtValorUnit17.Text) = True Then Me.txtValorUnit17.Text = Format(CType(Me.txtValorUnit17.Text, Decimal), "#0.00")
-        If Me.txtValorUnit17.Text <> "" And Me.txtQde17.Text <> "" Then Me.txtValorTot17.Text = Format(CType(Me.txtValorUnit17.Text, Decimal) * CType(Me.txtQde17.Text, Decimal), "#0.00") Else Me.txtValorTot17.Text = ""
+        If IsNumeric(Me.txtValorUnit17.Text) And IsNumeric(Me.txtQde17.Text) Then Me.txtValorTot17.Text = Format(CType(Me.txtValorUnit17.Text, Decimal) * CType(Me.txtQde17.Text, Decimal), "#0.00") Else Me.txtValorTot17.Text = ""
         EfetuaCalculos()
     End Sub
 
     Private Sub txtQde18_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQde18.LostFocus
         Me.txtQde18.Text = RPS.SomenteNumerosDeZero_a_Nove_e_Virgula(txtQde18.Text)
         If IsNumeric(Me.txtQde18.Text) = True Then Me.txtQde18.Text = Format(CType(Me.txtQde18.Text, Decimal), "#0.00")
-        If Me.txtValorUnit18.Text <> "" And Me.txtQde18.Text <> "" Then Me.txtValorTot18.Text = Format(CType(Me.txtValorUnit18.Text, Decimal) * CType(Me.txtQde18.Text, Decimal), "#0.00") Else Me.txtValorTot18.Text = ""
+        If IsNumeric(Me.txtValorUnit18.Text) And IsNumeric(Me.txtQde18.Text) Then Me.txtValorTot18.Text = Format(CType(Me.txtValorUnit18.Text, Decimal) * CType(Me.txtQde18.Text, Decimal), "#0.00") Else Me.txtValorTot18.Text = ""
         EfetuaCalculos()
     End Sub
 
     Private Sub txtValorUnit18_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValorUnit18.LostFocus
         Me.txtValorUnit18.Text = RPS.SomenteNumerosDeZero_a_Nove_e_Virgula(txtValorUnit18.Text)
         If IsNumeric(Me.txtValorUnit18.Text) = True Then Me.txtValorUnit18.Text = Format(CType(Me.txtValorUnit18.Text, Decimal), "#0.00")
-        If Me.txtValorUnit18.Text <> "" And Me.txtQde18.Text <> "" Then Me.txtValorTot18.Text = Format(CType(Me.txtValorUnit18.Text, Decimal) * CType(Me.txtQde18.Text, Decimal), "#0.00") Else Me.txtValorTot18.Text = ""
+        If IsNumeric(Me.txtValorUnit18.Text) And IsNumeric(Me.txtQde18.Text) Then Me.txtValorTot18.Text = Format(CType(Me.txtValorUnit18.Text, Decimal) * CType(Me.txtQde18.Text, Decimal), "#0.00") Else Me.txtValorTot18.Text = ""
         EfetuaCalculos()
     End Sub
 
     Private Sub txtQde19_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQde19.LostFocus
         Me.txtQde19.Text = RPS.SomenteNumerosDeZero_a_Nove_e_Virgula(txtQde19.Text)
         If IsNumeric(Me.txtQde19.Text) = True Then Me.txtQde19.Text = Format(CType(Me.txtQde19.Text, Decimal), "#0.00")
-        If Me.txtValorUnit19.Text <> "" And Me.txtQde19.Text <> "" Then Me.txtValorTot19.Text = Format(CType(Me.txtValorUnit19.Text, Decimal) * CType(Me.txtQde19.Text, Decimal), "#0.00") Else Me.txtValorTot19.Text = ""
+        If IsNumeric(Me.txtValorUnit19.Text) And IsNumeric(Me.txtQde19.Text) Then Me.txtValorTot19.Text = Format(CType(Me.txtValorUnit19.Text, Decimal) * CType(Me.txtQde19.Text, Decimal), "#0.00") Else Me.txtValorTot19.Text = ""
         EfetuaCalculos()
     End Sub
 
     Private Sub txtValorUnit19_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValorUnit19.LostFocus
         Me.txtValorUnit19.Text = RPS.SomenteNumerosDeZero_a_Nove_e_Virgula(txtValorUnit19.Text)
         If IsNumeric(Me.txtValorUnit19.Text) = True Then Me.txtValorUnit19.Text = Format(CType(Me.txtValorUnit19.Text, Decimal), "#0.00")
-        If Me.txtValorUnit19.Text <> "" And Me.txtQde19.Text <> "" Then Me.txtValorTot19.Text = Format(CType(Me.txtValorUnit19.Text, Decimal) * CType(Me.txtQde19.Text, Decimal), "#0.00") Else Me.txtValorTot19.Text = ""
+        If IsNumeric(Me.txtValorUnit19.Text) And IsNumeric(Me.txtQde19.Text) Then Me.txtValorTot19.Text = Format(CType(Me.txtValorUnit19.Text, Decimal) * CType(Me.txtQde19.Text, Decimal), "#0.00") Else Me.txtValorTot19.Text = ""
         EfetuaCalculos()
     End Sub
 
     Private Sub txtQde20_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQde20.LostFocus
         Me.txtQde20.Text = RPS.SomenteNumerosDeZero_a_Nove_e_Virgula(txtQde20.Text)
         If IsNumeric(Me.txtQde20.Text) = True Then Me.txtQde20.Text = Format(CType(Me.txtQde20.Text, Decimal), "#0.00")
-        If Me.txtValorUnit20.Text <> "" And Me.txtQde20.Text <> "" Then Me.txtValorTot20.Text = Format(CType(Me.txtValorUnit20.Text, Decimal) * CType(Me.txtQde20.Text, Decimal), "#0.00") Else Me.txtValorTot20.Text = ""
+        If IsNumeric(Me.txtValorUnit20.Text) And IsNumeric(Me.txtQde20.Text) Then Me.txtValorTot20.Text = Format(CType(Me.txtValorUnit20.Text, Decimal) * CType(Me.txtQde20.Text, Decimal), "#0.00") Else Me.txtValorTot20.Text = ""
         EfetuaCalculos()
     End Sub
 
     Private Sub txtValorUnit20_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValorUnit20.LostFocus
         Me.txtValorUnit20.Text = RPS.SomenteNumerosDeZero_a_Nove_e_Virgula(txtValorUnit20.Text)
         If IsNumeric(Me.txtValorUnit20.Text) = True Then Me.txtValorUnit20.Text = Format(CType(Me.txtValorUnit20.Text, Decimal), "#0.00")
-        If Me.txtValorUnit20.Text <> "" And Me.txtQde20.Text <> "" Then Me.txtValorTot20.Text = Format(CType(Me.txtValorUnit20.Text, Decimal) * CType(Me.txtQde20.Text, Decimal), "#0.00") Else Me.txtValorTot20.Text = ""
+        If IsNumeric(Me.txtValorUnit20.Text) And IsNumeric(Me.txtQde20.Text) Then Me.txtValorTot20.Text = Format(CType(Me.txtValorUnit20.Text, Decimal) * CType(Me.txtQde20.Text, Decimal), "#0.00") Else Me.txtValorTot20.Text = ""
         EfetuaCalculos()
     End Sub
 
