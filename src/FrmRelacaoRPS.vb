@@ -92,6 +92,7 @@ Public Class FrmRelacaoRPS
 
        
                 'Relatório relação de rps
+                FrmRelatorio.LiberarRelatorio()
                 If CodigoRelatorio = 2 Then
                     RelRelacao = New RelRelacaoRps
                     RelRelacao.SetDataSource(DtsRPS)

@@ -250,6 +250,7 @@ Public Class MdiPrincipal
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
+        FrmRelatorio.LiberarRelatorio()
         If TipRel = 6 Then
             Dim rpt As New RelRelacaoAIDF
             rpt.SetDataSource(dt)

@@ -19,6 +19,7 @@ Partial Public Class frmEmissaoRPS
             ' The first returned row's VRS decides the layout for the whole receipt. Below 4 it
             ' prints with the version 3 report, and 4 or above with the version 4 report.
             Dim Versao As Integer = ResRPS.Rows(0)("VRS")
+            FrmRelatorio.LiberarRelatorio()
             If Versao < 4 Then
                 Dim rpt As New RelMovRPSVersao3
                 rpt.SetDataSource(ResRPS)
@@ -112,7 +113,7 @@ Partial Public Class frmEmissaoRPS
                 Lbl_Documento.Text = Mid(doc, 1, 2) & "." & Mid(doc, 3, 3) & "." & Mid(doc, 6, 3) & "/" & Mid(doc, 9, 4) & "-" & Mid(doc, 13, 2)
             Else
                 mesdoc = dt.Rows(i)(4).ToString
-                Lbl_Documento.Text = Mid(mesdoc, 1, 3) & "." & Mid(mesdoc, 4, 3) & "." & Mid(mesdoc, 8, 3) & "-" & Mid(mesdoc, 12, 2)
+                Lbl_Documento.Text = Mid(mesdoc, 1, 3) & "." & Mid(mesdoc, 4, 3) & "." & Mid(mesdoc, 7, 3) & "-" & Mid(mesdoc, 10, 2)
             End If
             Lbl_Cidade.Text = dt.Rows(i)(5).ToString
             Lbl_Estado.Text = dt.Rows(i)(6).ToString
@@ -154,7 +155,6 @@ Partial Public Class frmEmissaoRPS
             .Items.Add("DF")
             .Items.Add("ES")
             .Items.Add("GO")
-            .Items.Add("IA")
             .Items.Add("MA")
             .Items.Add("MG")
             .Items.Add("MS")
@@ -302,6 +302,8 @@ Partial Public Class frmEmissaoRPS
             mskCep.Text = ""
             mskTlfTmd.Text = ""
             txtEmlTmd.Text = ""
+            txtInsMun.Text = ""
+            txtInsEst.Text = ""
         End If
     End Sub
 End Class

@@ -9,8 +9,8 @@ Namespace CrystalDecisions.ReportSource
 End Namespace
 
 Namespace CrystalDecisions.CrystalReports.Engine
-    Public Class ReportClass
-        Implements CrystalDecisions.ReportSource.IReportSource
+    Public Class ReportDocument
+        Implements CrystalDecisions.ReportSource.IReportSource, IDisposable
 
         Private _data As DataTable
 
@@ -29,5 +29,18 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Return _data
             End Get
         End Property
+
+        ''' <summary>Lets go of the data, as the engine lets go of a closed report.</summary>
+        Public Sub Close()
+            _data = Nothing
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
+        End Sub
+    End Class
+
+    Public Class ReportClass
+        Inherits ReportDocument
     End Class
 End Namespace
