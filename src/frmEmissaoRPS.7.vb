@@ -145,10 +145,19 @@ Partial Public Class frmEmissaoRPS
             tbcEmsRps.SelectTab(1)
             FlgCan = True
 
+        ElseIf TemValorNaoNumerico(txtQde01, txtQde02, txtQde03, txtQde04, txtQde05, txtQde06, txtQde07, txtQde08, txtQde09, txtQde10, _
+        txtQde11, txtQde12, txtQde13, txtQde14, txtQde15, txtQde16, txtQde17, txtQde18, txtQde19, txtQde20, _
+        txtValorUnit01, txtValorUnit02, txtValorUnit03, txtValorUnit04, txtValorUnit05, txtValorUnit06, txtValorUnit07, _
+        txtValorUnit08, txtValorUnit09, txtValorUnit10, txtValorUnit11, txtValorUnit12, txtValorUnit13, txtValorUnit14, _
+        txtValorUnit15, txtValorUnit16, txtValorUnit17, txtValorUnit18, txtValorUnit19, txtValorUnit20) Then
+            MsgBox("Quantidade e Valor Unitário devem conter somente números!", MsgBoxStyle.Information, "RPS Eletrônico")
+            tbcEmsRps.SelectTab(1)
+            FlgCan = True
+
         ElseIf CDec(IIf(txtQde01.Text = "", 0, txtQde01.Text)) > 9999999.99 Then
             ' Blank quantity text counts as 0. Any other text goes through CDec, which parses with
-            ' the current culture. Text that is not a number raises an InvalidCastException out of
-            ' this method instead of showing a message. The limit allows seven integer digits and
+            ' the current culture. Text that is not a number was already reported by the branch
+            ' before, with a message. The limit allows seven integer digits and
             ' two decimals: 9999999.99 passes, and 10000000 is reported. Items are checked from 01
             ' to 20, so the lowest-numbered offending item is the one named.
             MsgBox("Quantidade não deve exceder 9.999.999,99 no item 01.", MsgBoxStyle.Information, "RPS Eletrônico")
@@ -384,5 +393,20 @@ Partial Public Class frmEmissaoRPS
         End If
 
     End Sub
+
+    Private Function TemValorNaoNumerico(ByVal ParamArray caixas() As Control) As Boolean
+        For Each caixa As Control In caixas
+            If caixa.Text <> "" Then
+                Try
+                    Dim valor As Decimal = CDec(caixa.Text)
+                Catch ex As InvalidCastException
+                    Return True
+                Catch ex As OverflowException
+                    Return True
+                End Try
+            End If
+        Next
+        Return False
+    End Function
 
 End Class
