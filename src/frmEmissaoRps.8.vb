@@ -137,6 +137,7 @@ Partial Public Class frmEmissaoRPS
         txtValorTot20.Text = ""
 
         txtDeducao.Text = "0,00"
+        txtDesconto.Text = "0,00"
         txtVlrLqd.Text = "0,00"
         txtBaseCalc.Text = "0,00"
         txtInsMun.Text = ""
@@ -845,7 +846,7 @@ Partial Public Class frmEmissaoRPS
             txtQde01.Text = Format(CDec(txtQde01.Text), "#0.00")
         End If
 
-        If (Not txtValorUnit01.Text = "") And (Not txtQde01.Text = "") Then
+        If IsNumeric(txtValorUnit01.Text) And IsNumeric(txtQde01.Text) Then
             ' Decimal is used so that a product of two-decimal amounts has no binary rounding
             ' error before it is formatted.
             txtValorTot01.Text = Format(CDec(txtValorUnit01.Text) * CDec(txtQde01.Text), "#0.00")
@@ -862,7 +863,7 @@ Partial Public Class frmEmissaoRPS
             txtValorUnit01.Text = Format(CDec(txtValorUnit01.Text), "#0.00")
         End If
 
-        If (Not txtValorUnit01.Text = "") And (Not txtQde01.Text = "") Then
+        If IsNumeric(txtValorUnit01.Text) And IsNumeric(txtQde01.Text) Then
             txtValorTot01.Text = Format(CDec(txtValorUnit01.Text) * CDec(txtQde01.Text), "#0.00")
         Else
             txtValorTot01.Text = ""
@@ -877,7 +878,7 @@ Partial Public Class frmEmissaoRPS
             txtQde02.Text = Format(CDec(txtQde02.Text), "#0.00")
         End If
 
-        If (Not txtValorUnit02.Text = "") And (Not txtQde02.Text = "") Then
+        If IsNumeric(txtValorUnit02.Text) And IsNumeric(txtQde02.Text) Then
             txtValorTot02.Text = Format(CDec(txtValorUnit02.Text) * CDec(txtQde02.Text), "#0.00")
         Else
             txtValorTot02.Text = ""
@@ -892,7 +893,7 @@ Partial Public Class frmEmissaoRPS
             txtValorUnit02.Text = Format(CDec(txtValorUnit02.Text), "#0.00")
         End If
 
-        If (Not txtValorUnit02.Text = "") And (Not txtQde02.Text = "") Then
+        If IsNumeric(txtValorUnit02.Text) And IsNumeric(txtQde02.Text) Then
             txtValorTot02.Text = Format(CDec(txtValorUnit02.Text) * CDec(txtQde02.Text), "#0.00")
         Else
             txtValorTot02.Text = ""
@@ -907,7 +908,7 @@ Partial Public Class frmEmissaoRPS
             txtQde03.Text = Format(CDec(txtQde03.Text), "#0.00")
         End If
 
-        If (Not txtValorUnit03.Text = "") And (Not txtQde03.Text = "") Then
+        If IsNumeric(txtValorUnit03.Text) And IsNumeric(txtQde03.Text) Then
             txtValorTot03.Text = Format(CDec(txtValorUnit03.Text) * CDec(txtQde03.Text), "#0.00")
         Else
             txtValorTot03.Text = ""
@@ -922,7 +923,7 @@ Partial Public Class frmEmissaoRPS
             txtValorUnit03.Text = Format(CDec(txtValorUnit03.Text), "#0.00")
         End If
 
-        If (Not txtValorUnit03.Text = "") And (Not txtQde03.Text = "") Then
+        If IsNumeric(txtValorUnit03.Text) And IsNumeric(txtQde03.Text) Then
             txtValorTot03.Text = Format(CDec(txtValorUnit03.Text) * CDec(txtQde03.Text), "#0.00")
         Else
             txtValorTot03.Text = ""
