@@ -241,6 +241,7 @@ Partial Public Class FrmLogin
             Return 11
         Catch de As FbException
             MsgBox(de.Message)
+            If cn.State = ConnectionState.Open Then cn.Close()
             Return -1
         End Try
 

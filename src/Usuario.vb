@@ -76,6 +76,7 @@ Public Class Usuario
 
         Catch myError As FirebirdSql.Data.FirebirdClient.FbException
             MsgBox(myError.Message, vbCritical, "RPS Eletrônico")
+            If cn.State = ConnectionState.Open Then cn.Close()
             Return (0)
         End Try
 

@@ -125,7 +125,6 @@ Public Class frmCadTmd
             .Items.Add("DF")
             .Items.Add("ES")
             .Items.Add("GO")
-            .Items.Add("IA")
             .Items.Add("MA")
             .Items.Add("MG")
             .Items.Add("MS")
