@@ -242,6 +242,23 @@ Public Class CadastroTests
     End Sub
 
     <Fact>
+    Sub Usuario_OutroCodigo_NaoFicaComOsDadosDoAnterior()
+        Executar("INSERT INTO TbUsr (CodCadBic, CodUsr, NomUsr, PwdUsr, SitUsr) VALUES ('123456', 'ana', 'Ana', 'senha2', 'A')")
+        Executar("INSERT INTO TbUsr (CodCadBic, CodUsr, NomUsr, PwdUsr, SitUsr) VALUES ('123456', 'joao', 'Joao', 'senha3', 'I')")
+        Dim cad = CType(Abrir(Entrar("Admin", "senha1"), "Usuario"), FrmCadUsuario)
+        cad.cmbCodUsr.Text = "joao"
+        Chamar(cad, "cmbCodUsr_LostFocus")
+        Chamar(cad, "cmbCodUsr_DropDown")
+        Assert.Equal({"joao", "Joao"}, {cad.cmbCodUsr.Text, cad.txtNomUsr.Text})
+        cad.cmbCodUsr.SelectedIndex = 0
+        Chamar(cad, "cmbCodUsr_SelectionChangeCommitted")
+        Chamar(cad, "cmbCodUsr_LostFocus")
+        cad.cmbCodUsr.Text = "maria"
+        Chamar(cad, "cmbCodUsr_LostFocus")
+        Assert.Equal({"", ""}, {cad.txtNomUsr.Text, cad.txtPwdUsr.Text})
+    End Sub
+
+    <Fact>
     Sub Usuario_Recusados()
         Dim mdi = Entrar("Admin", "senha1")
         Dim cad = CType(Abrir(mdi, "Usuario"), FrmCadUsuario)
@@ -269,6 +286,8 @@ Public Class CadastroTests
         Assert.Equal({0.65D, 0D, 11D, 11D}, Consultar("SELECT AlqPIS, AlqIR, AlqINSS, FrmTbc FROM TbCfg").Rows(0).ItemArray.Select(Function(v) CDec(v)))
         cfg = CType(Abrir(mdi, "Configuração"), FrmConfiguracao)
         Assert.Equal({"0,6500", "11,0000", "Simples Nacional"}, {cfg.txtAlqPIS.Text, cfg.txtAlqINSS.Text, cfg.cmbFrmTbc.Text})
+        cfg.txtAlqIR.Text = "1,5a"
+        Assert.Equal({"Alíquota inválida."}, Salvar(mdi))
         cfg.txtAlqIR.Text = "1,5"
         Assert.Equal({"Registro alterado com sucesso!"}, Salvar(mdi))
         Assert.Equal(1.5D, Consultar("SELECT AlqIR FROM TbCfg").Rows(0)(0))

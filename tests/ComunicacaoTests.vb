@@ -61,6 +61,7 @@ Public Class ComunicacaoTests
         CriarRps(1, #3/10/2024#)
         Assert.Equal({"Informe o exercício de referência maior que 1900!"}, Exportar("1899", 3))
         Assert.Equal({"Não existe movimento no período informado!"}, Exportar("2024", 2))
+        Assert.Equal({"Não existe movimento no período informado!"}, Exportar("2100", 2))
         Assert.Empty(Arquivos())
     End Sub
 

@@ -12,6 +12,7 @@ Public Class DocumentoTests
         Assert.False(doc.CheckCNPJ("1122233300018"))
         Assert.True(doc.CheckCNPJ("12345674"))
         Assert.False(doc.CheckCNPJ("12345675"))
+        Assert.True(doc.CheckCNPJ("23456783"))
     End Sub
 
     <Fact>
@@ -22,6 +23,7 @@ Public Class DocumentoTests
         Assert.False(doc.CHECKCPF("52998224715"))
         Assert.False(doc.CHECKCPF("52998224724"))
         Assert.False(doc.CHECKCPF("11111111111"))
+        Assert.False(doc.CHECKCPF("00000000000"))
         Assert.False(doc.CHECKCPF("5299822472"))
     End Sub
 

@@ -119,6 +119,10 @@ Public Class EmissaoRpsTests
         Executar("UPDATE TbRpsArz SET FlgSit = 1")
         Preencher(f)
         Assert.Equal({"Não foi possível gravar o RPS, verifique suas AIDFs!"}, Emitir(f))
+        Executar("UPDATE TbRpsArz SET FlgSit = 0")
+        Preencher(f)
+        f.txtQde03.Text = ","
+        Assert.Equal({"Quantidade e Valor Unitário devem conter somente números!"}, Emitir(f))
         Assert.Empty(Consultar("SELECT 1 FROM TBMOVRPS").Rows)
     End Sub
 
@@ -218,5 +222,16 @@ Public Class EmissaoRpsTests
         f.txtDeducao.Text = "200,00"
         Chamar(f, "txtDeducao_LostFocus")
         Assert.Equal({"200,00", "10,00"}, Textos(f, "txtBaseCalc", "txtVlrIssqn"))
+        ' A quantity that is no number leaves its line without a total; with no line left, no withholding is left.
+        For Each linha In {"01", "04", "17", "03"}
+            Cmp(f, "txtValorUnit" & linha).Text = "10,00"
+            Cmp(f, "txtQde" & linha).Text = ","
+            ComMensagens(Sub() Chamar(f, "txtQde" & linha & "_LostFocus"))
+            Assert.Equal("", Cmp(f, "txtValorTot" & linha).Text)
+        Next
+        Assert.Equal({"0,00", "0,00"}, Textos(f, "txtVlrPIS", "txtVlrCOFINS"))
+        f.txtDesconto.Text = "10,00"
+        f.CancelarCampos()
+        Assert.Equal("0,00", f.txtDesconto.Text)
     End Sub
 End Class

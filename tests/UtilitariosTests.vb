@@ -22,6 +22,8 @@ Public Class UtilitariosTests
     <Fact>
     Sub CopiaDeSeguranca_CopiaOBanco()
         Menu("CópiaDeSegurança")
+        Formularios.FrmCopiaSeguranca.Txt_Caminho.Text = Path.Combine(pasta, "falta")
+        Assert.StartsWith("Erro ao fazer cópia de segurança.", Salvar(mdi).Single())
         Formularios.FrmCopiaSeguranca.Txt_Caminho.Text = pasta
         ' The server rewrites pages of an open database at any moment: shut it, so that file and copy can be compared.
         FirebirdSql.Data.FirebirdClient.FbConnection.ClearAllPools()
