@@ -9,19 +9,19 @@ Partial Public Class RPS
     ''' </summary>
     Public Function Exportar(ByVal CodCadBic As String, ByVal DatIni As Date, ByVal DatFim As Date, ByVal Caminho As String, ByVal NomeArquivo As String) As DataTable
 
-        Dim a As FbCommand
-        Dim b As New FbDataAdapter, c As New DataTable
+        Dim cmd As FbCommand
+        Dim da As New FbDataAdapter, dt As New DataTable
         Dim pArq As IO.StreamWriter
         Dim Linha As String, Cont As Integer, LinhaAux As Integer
         Dim RegVlr As DataRow, Continua As Boolean
         Dim ContArq As Integer, LimiteRegs As Integer, ContIni As Integer
 
-        a = New FbCommand
+        cmd = New FbCommand
         ' Each receipt's first 20 items are flattened into columns DesSvcNN, QdeSvcNN and
         ' VlrUntNN, and a missing item reads as '' or 0. Items numbered above 20 are never
         ' exported. Receipts found in tbretrps for the same CodCadBic are skipped. Rows are
         ' ordered by NumNotRps, which sets the order of the files.
-        a.CommandText = " SELECT a.CodCadBic, a.NomTmd, a.NumDocTmd, a.DesEndTmd, a.NomBaiTmd," & _
+        cmd.CommandText = " SELECT a.CodCadBic, a.NomTmd, a.NumDocTmd, a.DesEndTmd, a.NomBaiTmd," & _
                 "        a.NomCidTmd, a.CodEstTmd, a.EmlTmd, a.TlfTmd, a.CodAti," & _
                 "        coalesce((Select DesSvc From TbMovRpsIte Where CodCadBic = A.CodCadBic AND NumNotRps = A.NumNotRps and NumIte = 1),'')   AS DesSvc01, " & _
                 "        coalesce((Select QdeSvc From TbMovRpsIte Where CodCadBic = A.CodCadBic AND NumNotRps = A.NumNotRps and NumIte = 1),0)    AS QdeSvc01, " & _
@@ -117,17 +117,17 @@ Partial Public Class RPS
 
         ' The same @CodCadBic is used by the outer filter and by the tbretrps subquery. BETWEEN
         ' includes both DatIni and DatFim.
-        a.Parameters.Add("@CodCadBic", CodCadBic)
-        a.Parameters.Add("@DatIni", DatIni)
-        a.Parameters.Add("@DatFim", DatFim)
-        a.Connection = cn
+        cmd.Parameters.Add("@CodCadBic", CodCadBic)
+        cmd.Parameters.Add("@DatIni", DatIni)
+        cmd.Parameters.Add("@DatFim", DatFim)
+        cmd.Connection = cn
 
         Try
-            b.SelectCommand = a
-            b.Fill(c)
+            da.SelectCommand = cmd
+            da.Fill(dt)
             ' An empty result writes no file and only shows a message. The empty table is still
             ' returned.
-            If c.Rows.Count > 0 Then
+            If dt.Rows.Count > 0 Then
                 Continua = False
                 ContArq = 0
                 ' This is the receipt limit per file; it counts RPS2 records, not lines.
@@ -135,9 +135,9 @@ Partial Public Class RPS
                 ' The maximum is Count - 1, and the bar moves one step per receipt, capped at the
                 ' maximum. It is forced to full after the last file. With one row the maximum is 0
                 ' and the bar does not move until then.
-                FrmGeraArqRps.ProgressBar1.Maximum = c.Rows.Count - 1
-                For Cont = 0 To c.Rows.Count - 1
-                    RegVlr = c.Rows(Cont)
+                FrmGeraArqRps.ProgressBar1.Maximum = dt.Rows.Count - 1
+                For Cont = 0 To dt.Rows.Count - 1
+                    RegVlr = dt.Rows(Cont)
 
                     ' The cap keeps Value from exceeding Maximum. Assigning a value past Maximum
                     ' would raise an exception.
@@ -450,7 +450,7 @@ Partial Public Class RPS
                 MsgBox("Não existe movimento no período informado!", _
                       MsgBoxStyle.Information, "RPS Eletrônico")
             End If
-            Return c
+            Return dt
         Catch ex As Exception
             ' Any failure, from the query, a field wider than its width, file access or
             ' compression, ends up here. The message is shown and the progress bar is reset to 0.
@@ -460,7 +460,7 @@ Partial Public Class RPS
                 IO.File.Delete(Caminho + "\" + NomeArquivo + Format(DatFim, "yyyyMM") + Format(ContArq, "_00") + ".RPST")
             End If
             FrmGeraArqRps.ProgressBar1.Value = 0
-            Return c
+            Return dt
         End Try
 
     End Function
