@@ -256,7 +256,6 @@ Public Class Contribuinte
             cn.Open()
             da.UpdateCommand = cmd
             da.UpdateCommand.ExecuteNonQuery()
-            cn.Close()
         Finally
             If cn.State = ConnectionState.Open Then
                 cn.Close()

@@ -93,9 +93,8 @@ Public Class FrmCopiaSeguranca
             MsgBox("Cópia de Segurança salva em " & Txt_Caminho.Text & "\" & NomeArquivo, MsgBoxStyle.Information, "Cópia de Segurança")
 
         Catch ex As Exception
-            ' Any copy failure is reported and the routine returns, leaving the form open.
+            ' Any copy failure is reported, and the form stays open.
             MsgBox("Erro ao fazer cópia de segurança." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Atenção")
-            Exit Sub
         Finally
             ' O cursor do mouse volta ao normal
             Me.Cursor = Cursors.Default
