@@ -116,7 +116,8 @@ Partial Public Class RPS
         Try
 
             ' The number is only read here. It stays free until GravaRpsArz runs after the header
-            ' and all items. If an insert fails first, the catch skips that step.
+            ' and all items. If an insert fails first, the catch skips that step, and closing the
+            ' connection rolls back the header and items written in the same transaction.
             NumNotRps = RetornarProximoNumRPS(CodCadBic)
 
             If NumNotRps > 0 Then
@@ -167,9 +168,9 @@ Partial Public Class RPS
 
                 cmd.Connection = cn
                 cn.Open()
+                cmd.Transaction = cn.BeginTransaction()
                 da.UpdateCommand = cmd
                 da.UpdateCommand.ExecuteNonQuery()
-                cn.Close()
 
                 'grava itens
                 For i = 1 To 20
@@ -215,14 +216,14 @@ Partial Public Class RPS
                         cmd.Parameters.Add("@QdeSvc", QdeSvc)
                         cmd.Parameters.Add("@VlrUnt", VlrUnt)
 
-                        cn.Open()
                         da.UpdateCommand = cmd
                         da.UpdateCommand.ExecuteNonQuery()
-                        cn.Close()
 
                     End If
 
                 Next
+                cmd.Transaction.Commit()
+                cn.Close()
 
                 'Codigo que deixa o status do RPS Arz como usado
                 GravaRpsArz(CodCadBic, NumNotRps)

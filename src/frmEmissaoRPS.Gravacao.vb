@@ -303,13 +303,14 @@ Partial Public Class frmEmissaoRPS
                                   txtInsEst.Text, txtCidade.Text, cmbEstado.Text, txtEndereco.Text, txtBairro.Text, mskCep.Text, mskTlfTmd.Text, txtEmlTmd.Text, 0, "", Nothing, CodRetido, _
                                   ValorDesconto, ValorAliquo, MdiPrincipal.UsuarioAtivo, txtObs.Text, ValorPIS, ValorCOFINS, ValorINSS, ValorIR, ValorCSLL, ValorOutrasRetencoes, txtDesOtrRtn.Text, VlrRetido)
 
-        ' IncluirRPS signals failure with -1, while AlterarRPS signals it with 0. Any other value
-        ' is kept in viNumRPS as the saved receipt's number.
+        ' IncluirRPS signals failure with -1, or with 0 after showing a Firebird error. Any other
+        ' value is kept in viNumRPS as the saved receipt's number.
         If viNumRPS = -1 Then
             MsgBox("Não foi possível gravar o RPS, verifique suas AIDFs!", MsgBoxStyle.Critical, "Rps Eletrônico")
             FlgCan = True
             Exit Sub
         End If
+        If viNumRPS = 0 Then FlgCan = True
 
     End Sub
 

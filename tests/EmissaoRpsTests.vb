@@ -124,6 +124,15 @@ Public Class EmissaoRpsTests
         f.txtQde03.Text = ","
         Assert.Equal({"Quantidade e Valor Unitário devem conter somente números!"}, Emitir(f))
         Assert.Empty(Consultar("SELECT 1 FROM TBMOVRPS").Rows)
+        ' A line the database refuses leaves no receipt behind and keeps the typed input; the number stays usable.
+        Preencher(f)
+        f.txtServico03.Text = "Piso ≥ 10 m"
+        Assert.Single(Emitir(f))
+        Assert.Empty(Consultar("SELECT 1 FROM TBMOVRPS").Rows)
+        Assert.Equal("CLIENTE X", f.Cmb_Nome.Text)
+        f.txtServico03.Text = "Piso de 10 m"
+        Emitir(f)
+        Assert.Equal(100, Consultar("SELECT NumNotRps FROM TBMOVRPS").Rows(0)(0))
     End Sub
 
     <Fact>
